@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents KryptonDropButton4 As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents KryptonDropButton3 As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents KryptonLabel42 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup12 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonButton5 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton4 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel41 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup14 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonButton12 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonDropButton1 As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents KryptonLabel39 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents panPísmo As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonColorButton1 As ComponentFactory.Krypton.Toolkit.KryptonColorButton
+    Friend WithEvents KryptonNumericUpDown1 As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
+    Friend WithEvents KryptonButton14 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton15 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton13 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel38 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel40 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup11 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents chbPřipíchnuté As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents btnJump1 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnJump3 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnJump2 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnJump5 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnJump4 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnJump7 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnJump6 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents cbPoznámka As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents KryptonLabel36 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel35 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents cbSkupina As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents KryptonLabel37 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel65 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup10 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents panSave As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonButton16 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton21 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents txPozn As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents txSkup As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonLabel45 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel44 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel46 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents rtBox As rtbPrint.RichTextBoxPrintCtrl.RichTextBoxPrintCtrl
+    Friend WithEvents KryptonCheckButton1 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonLabel67 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblStatPozn As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblStatSkupin As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents kryptonlabel As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnNeukládat As ComponentFactory.Krypton.Toolkit.KryptonButton
+End Class

@@ -1,0 +1,50 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents btnUložit As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton10 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonButton11 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonButton8 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonButton9 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonButton6 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonButton7 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents chSetRez As ComponentFactory.Krypton.Toolkit.KryptonCheckSet
+    Friend WithEvents chSetZarovnání As ComponentFactory.Krypton.Toolkit.KryptonCheckSet
+    Friend WithEvents KryptonButton35 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonCheckButton35 As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonButton99 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton36 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonGroup3 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonLabel68 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel69 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel71 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel70 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup22 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
+    Friend WithEvents KryptonLabel72 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton37 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents chbEfects As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents KryptonLabel73 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents chbPísmoExtended As ComponentFactory.Krypton.Toolkit.KryptonCheckButton
+    Friend WithEvents KryptonLabel74 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblNáhledStylu As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonCheckButton10 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonCheckButton9 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonCheckButton8 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonCheckButton7 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonCheckButton6 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonCheckButton5 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonCheckButton4 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonCheckButton3 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonCheckButton2 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonGroup13 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents numStyl As ComponentFactory.Krypton.Toolkit.KryptonNumericUpDown
+    Friend WithEvents KryptonLabel76 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonCheckButton11 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel75 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup23 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents lblDetailZměněno As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblDetailVelikost As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblDetailZnaky As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel80 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+End Class
