@@ -221,6 +221,7 @@ Partial Public Class Form1
         chbInTask.Checked = ini.ReadString("General", "OnTask", True)
         chbHideToSysTray.Checked = ini.ReadString("General", "HideToSysTray", False)
         chbEfects.Checked = ini.ReadString("General", "Effects", True)
+        KryptonComboBox3.SelectedIndex = ini.ReadInteger("General", "StartTab", 0)
 
         ' Any failure while counting leaves both statistics labels unchanged.
         Try

@@ -262,7 +262,7 @@ Partial Public Class Form1
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\dwn.txt") = True Then
                 My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\dwn.txt")
             End If
-            My.Computer.Network.DownloadFile("http://notes-app.example/aktual/vergmym.txt", My.Application.Info.DirectoryPath & "\dwn", Nothing, Nothing, False, 999999, True)
+            My.Computer.Network.DownloadFile(ini.ReadString("General", "UpdateUrl", "http://notes-app.example/aktual/vergmym.txt"), My.Application.Info.DirectoryPath & "\dwn", Nothing, Nothing, False, 999999, True)
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\dwn") = True Then
                 My.Computer.FileSystem.RenameFile(My.Application.Info.DirectoryPath & "\dwn", "dwn.txt")
             End If

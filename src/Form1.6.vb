@@ -151,6 +151,7 @@ Partial Public Class Form1
         Dim shellLink1 As New JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Me.Text)
         shellLink1.Title = "Aktivovat program"
         shellLink1.Arguments = "actme"
+        categoryLinkPaths1.AddJumpListItems(shellLink1)
 
         MYjumplist.AddCustomCategories(categoryLinkPaths4)
         MYjumplist.AddCustomCategories(categoryLinkPaths1)
