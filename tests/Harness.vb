@@ -37,6 +37,7 @@ Public MustInherit Class FormTest
     <SetUp>
     Public Sub Clean()
         User = TestContext.CurrentContext.Test.MethodName
+        Said.Clear()
         For Each složka In {Notes, Path.Combine(App, "Backup", "test", User)}
             If Directory.Exists(složka) Then Directory.Delete(složka, True)
         Next
@@ -139,6 +140,14 @@ Public MustInherit Class FormTest
             End If
         Next
     End Sub
+
+    '//Prostý text uložené poznámky
+    Protected Shared Function RtfText(soubor As String) As String
+        Using r As New RichTextBox
+            r.LoadFile(soubor, RichTextBoxStreamType.RichText)
+            Return r.Text.TrimEnd()
+        End Using
+    End Function
 
     '//Poslední zpráva, kterou program ukázal
     Protected ReadOnly Property LastSaid As String

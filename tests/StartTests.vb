@@ -1,5 +1,3 @@
-Imports Gold_MyMemory
-
 Public Class StartTests
     Inherits FormTest
 
@@ -15,12 +13,68 @@ Public Class StartTests
         Assert.AreEqual(0.85, f.Opacity, 0.01)
         Assert.IsTrue(f.TopMost)
         Assert.IsFalse(f.ShowInTaskbar)
-        Assert.AreEqual("1", f.lblStatSkupin.Text)
-        Assert.AreEqual("1", f.lblStatPozn.Text)
-        Assert.AreEqual("5", f.lblStatSumStart.Text)
-        Assert.AreEqual("1.1.2026", f.lblStatLastStart.Text)
-        Assert.AreEqual("4.2", f.lblPcVerze.Text)
+        Assert.AreEqual({"1", "1", "5", "1.1.2026", "4.2"}, {f.lblStatSkupin.Text, f.lblStatPozn.Text, f.lblStatSumStart.Text, f.lblStatLastStart.Text, f.lblPcVerze.Text})
+        Assert.IsTrue(WasDisabled)
         Assert.AreEqual("100", f.ProgressBar1.Text)
+    End Sub
+
+    <Test>
+    Public Sub J02_RtfFromCommandLineOpensInEditor()
+        Directory.CreateDirectory(Path.Combine(Notes, "Práce"))
+        File.WriteAllText(Path.Combine(Notes, "Práce", "Úkol.rtf"), "{\rtf1 uvnitr}")
+        Start(App & "\test\" & User & "\Práce\Úkol.rtf")
+        '//Neaktivovaný program se po startu vrátí na první kartu; uživatel pak otevře editor
+        f.XtraTabControl2.SelectedTabPage = f.TabEditor
+        Assert.AreEqual({"Práce", "Úkol", "uvnitr"}, {f.cbSkupina.Text, f.cbPoznámka.Text, f.rtBox.Text})
+        f.Close()
+
+        Directory.CreateDirectory(Path.Combine(App, "externí"))
+        File.WriteAllText(Path.Combine(App, "externí", "Dopis.rtf"), "{\rtf1 venku}")
+        Start(App & "\externí\Dopis.rtf")
+        f.XtraTabControl2.SelectedTabPage = f.TabEditor
+        Assert.AreEqual({"Editor externího souboru rtf", "venku"}, {f.KryptonLabel40.Text, f.rtBox.Text})
+        f.Close()
+
+        '//Soubor zamčený jiným programem nejde přečíst
+        Using zámek = File.Open(Path.Combine(App, "externí", "Dopis.rtf"), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            Start(App & "\externí\Dopis.rtf")
+        End Using
+        StringAssert.StartsWith("Poznámku nelze otevřít: ", LastSaid)
+    End Sub
+
+    <Test>
+    Public Sub J03_LooseNotesOfOlderVersionMoveToImportovano()
+        Directory.CreateDirectory(Notes)
+        File.WriteAllText(Path.Combine(Notes, "stará.rtf"), "{\rtf1 x}")
+        Start()
+        Assert.IsFalse(File.Exists(Path.Combine(Notes, "stará.rtf")))
+        Assert.IsTrue(File.Exists(Path.Combine(Notes, "Importováno", "stará.rtf")))
+    End Sub
+
+    <Test>
+    Public Sub J04_CloseSavesBoundsAndOpenNoteAndAsksForNewNote()
+        Directory.CreateDirectory(Path.Combine(Notes, "Práce"))
+        File.WriteAllText(Path.Combine(Notes, "Práce", "Úkol.rtf"), "{\rtf1 staré}")
+        Start()
+        f.XtraTabControl2.SelectedTabPage = f.TabEditor
+        f.cbSkupina.Text = "Práce"
+        f.cbPoznámka.Text = "Úkol"
+        f.rtBox.Text = "nové"
+        f.Size = New Size(720, 510)
+        Dim místo = f.Location
+        f.Close()
+        Assert.IsTrue(f.IsDisposed)
+        Assert.AreEqual("nové", RtfText(Path.Combine(Notes, "Práce", "Úkol.rtf")))
+        CollectionAssert.IsSubsetOf({"LocX=" & místo.X, "LocY=" & místo.Y, "SizX=720", "SizY=510"}, File.ReadAllLines(Ini))
+
+        Start()
+        f.XtraTabControl2.SelectedTabPage = f.TabEditor
+        f.rtBox.Text = "neuložená"
+        Answer("Yes")
+        f.Close()
+        Assert.AreEqual("Máte novou neuloženou poznámku. Chcete ji uložit?", LastSaid)
+        Assert.IsFalse(f.IsDisposed)
+        Assert.IsTrue(f.panSave.Visible)
     End Sub
 
 End Class
