@@ -200,6 +200,19 @@ Namespace ComponentFactory.Krypton.Toolkit
         Inherits Form
         Public ReadOnly Property StateCommon As New PaletteForm
         Public ReadOnly Property StateInactive As New PaletteForm
+        Private shownOnce As Boolean
+
+        ' Windows raises Load once, before the form is first shown. Mono raises it again whenever it
+        ' recreates the window, as a ShowInTaskbar change does, and Form1_Load would then reread
+        ' set.ini over the user's unsaved choices.
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            If Not shownOnce Then MyBase.OnLoad(e)
+        End Sub
+
+        Protected Overrides Sub OnShown(e As EventArgs)
+            shownOnce = True
+            MyBase.OnShown(e)
+        End Sub
     End Class
 
     Public Class KryptonManager
