@@ -38,6 +38,9 @@ Public MustInherit Class FormTest
     Public Sub Clean()
         User = TestContext.CurrentContext.Test.MethodName
         Said.Clear()
+        chyby.Clear()
+        RemoveHandler Application.ThreadException, AddressOf Zachyť
+        AddHandler Application.ThreadException, AddressOf Zachyť
         For Each složka In {Notes, Path.Combine(App, "Backup", "test", User)}
             If Directory.Exists(složka) Then Directory.Delete(složka, True)
         Next
@@ -54,6 +57,16 @@ Public MustInherit Class FormTest
         End If
         answerer.Stop()
         answers.Clear()
+        If chyby.Count > 0 Then Assert.Fail(chyby(0).ToString())
+    End Sub
+
+    '//Výjimky z obsluh událostí programu; bez obsluhy by Mono ukončil aplikaci i s okny dalších testů
+    Private Shared ReadOnly chyby As New List(Of Exception)
+
+    Private Shared Sub Zachyť(sender As Object, e As ThreadExceptionEventArgs)
+        '//Staré okno zavřeného formuláře, které Mono po změně ShowInTaskbar ještě obsluhuje
+        If TypeOf e.Exception Is ObjectDisposedException Then Return
+        chyby.Add(e.Exception)
     End Sub
 
     Protected Function Start(ParamArray args As String()) As Form1

@@ -18,6 +18,7 @@ Public Class SettingsTests
         Assert.AreEqual("Stav nastavení: Změny uloženy", f.KryptonLabel24.Text)
         CollectionAssert.IsSubsetOf({"Opac=80", "OnTop=True", "OnTask=False", "HideToSysTray=True", "Effects=False", "StartTab=1"}, File.ReadAllLines(Ini))
         f.Close()
+        Directory.CreateDirectory(Path.Combine(Notes, "Domov"))
         Start()
         Assert.AreEqual(0.8, f.Opacity, 0.01)
         Assert.AreEqual(80, f.numOpacity.Value)
@@ -27,16 +28,8 @@ Public Class SettingsTests
         Assert.IsFalse(f.chbEfects.Checked)
         Assert.AreEqual("Editor poznámek", f.KryptonComboBox3.Text)
         Assert.AreEqual("Stav nastavení: Žádné změny", f.KryptonLabel24.Text)
-        KeepAside()
-    End Sub
-
-    '//Mono nechá po okně, které ShowInTaskbar = False dostalo už ve Form1_Load, staré okno, jehož
-    '//zprávy po Dispose ukončí aplikaci i s okny dalších testů; okno proto zůstane skryté
-    Private Sub KeepAside()
-        f.Hide()
-        Dim forms = Global.Gold_MyMemory.My.MyProject.Forms
-        forms.GetType().GetField("m_Form1").SetValue(forms, Nothing)
-        f = Nothing
+        '//Start otevřel kartu editoru (naplnil skupiny); neaktivovaný program pak ukáže první kartu
+        CollectionAssert.Contains(f.cbSkupina.Items, "Domov")
     End Sub
 
     <Test>
