@@ -1,0 +1,373 @@
+Imports System.Reflection
+Imports Gold_MyMemory
+
+''' <summary>
+''' The Editor tab's jobs (J9-J19), driven on the real Form1 as a user does.
+''' </summary>
+Public Class EditorTests
+    Inherits FormTest
+
+    Private Sub Editor()
+        f.XtraTabControl2.SelectedTabPage = f.TabEditor
+    End Sub
+
+    Private Sub StartEditor()
+        Start()
+        Editor()
+    End Sub
+
+    Private Function Note(group As String, name As String, Optional text As String = "") As String
+        Directory.CreateDirectory(Path.Combine(Notes, group))
+        Dim cesta = Path.Combine(Notes, group, name & ".rtf")
+        File.WriteAllText(cesta, "{\rtf1\ansi " & text & "}")
+        Return cesta
+    End Function
+
+    '//Text poznámky, jak ho uložil editor
+    Private Shared Function TextIn(cesta As String) As String
+        Using r As New RichTextBox
+            r.LoadFile(cesta, RichTextBoxStreamType.RichText)
+            Return r.Text.Trim()
+        End Using
+    End Function
+
+    '//Volba položky v nabídce Krypton (stand-in ji ukazuje jako ContextMenuStrip)
+    Private Shared Sub Choose(item As Object)
+        CType(item.GetType().GetField("ClickEvent", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(item), [Delegate]).DynamicInvoke(item, EventArgs.Empty)
+        Application.DoEvents()
+    End Sub
+
+    '//Událost myši nebo odkazu, kterou jinak vyvolá uživatel
+    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
+        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    Private Declare Function XOpenDisplay Lib "libX11" (name As IntPtr) As IntPtr
+    Private Declare Function XDefaultRootWindow Lib "libX11" (display As IntPtr) As IntPtr
+    Private Declare Ansi Function XInternAtom Lib "libX11" (display As IntPtr, name As String, onlyIfExists As Boolean) As IntPtr
+    Private Declare Function XChangeProperty Lib "libX11" (display As IntPtr, window As IntPtr, prop As IntPtr, type As IntPtr, format As Integer, mode As Integer, ByRef data As IntPtr, count As Integer) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11" (display As IntPtr) As Integer
+
+    '//Xvfb nemá správce oken: test za něj označí hlavní okno jako aktivní (_NET_ACTIVE_WINDOW),
+    '//jako po kliknutí uživatele do okna, aby SendKeys psal do editoru
+    Private Sub ActivateWindow()
+        Dim d = XOpenDisplay(IntPtr.Zero)
+        XChangeProperty(d, XDefaultRootWindow(d), XInternAtom(d, "_NET_ACTIVE_WINDOW", False), New IntPtr(33), 32, 0, f.Handle, 1)
+        XCloseDisplay(d)
+        Pump()
+    End Sub
+
+    <Test>
+    Public Sub J09_NewNoteSavesIntoItsGroupFolder()
+        StartEditor()
+        f.rtBox.Text = "first"
+        f.btnUložit.PerformClick()
+        Assert.IsTrue(f.panSave.Visible)
+        f.txSkup.Text = "Práce"
+        f.txPozn.Text = "Úko"
+        f.KryptonButton21.PerformClick()
+        StringAssert.StartsWith("Poznámku nelze uložit", LastSaid)
+
+        f.txPozn.Text = "Úkol"
+        f.KryptonButton21.PerformClick()
+        Dim cesta = Path.Combine(Notes, "Práce", "Úkol.rtf")
+        Assert.AreEqual("first", TextIn(cesta))
+        Assert.AreEqual("", f.rtBox.Text)
+        Assert.IsFalse(f.panSave.Visible)
+
+        f.rtBox.Text = "second"
+        f.btnUložit.PerformClick()
+        Answer("Yes")
+        f.KryptonButton21.PerformClick()
+        StringAssert.StartsWith("Poznámka s tímto názvem v zadané sekci již existuje", LastSaid)
+        Assert.AreEqual("second", TextIn(cesta))
+    End Sub
+
+    <Test>
+    Public Sub J10_OpenEditAndSwitchSavesTheNote()
+        Dim úkol = Note("Práce", "Úkol", "one")
+        Dim plán = Note("Práce", "Plán", "two")
+        StartEditor()
+        CollectionAssert.AreEqual({"Práce"}, f.cbSkupina.Items)
+        f.cbSkupina.Text = "Práce"
+        CollectionAssert.AreEquivalent({"Úkol", "Plán"}, f.cbPoznámka.Items)
+        f.cbPoznámka.Text = "Úkol"
+        Assert.AreEqual("one", f.rtBox.Text.Trim())
+
+        f.rtBox.Text = "one edited"
+        f.cbPoznámka.Text = "Plán"
+        Assert.AreEqual("one edited", TextIn(úkol))
+        Assert.AreEqual("two", f.rtBox.Text.Trim())
+
+        f.rtBox.Text = "two saved"
+        f.btnUložit.PerformClick()
+        Assert.AreEqual("two saved", TextIn(plán))
+        Assert.AreEqual("two saved", f.rtBox.Text.Trim())
+
+        f.rtBox.Text = "two left"
+        f.XtraTabControl2.SelectedTabPage = f.TabHome
+        Assert.AreEqual("two left", TextIn(plán))
+
+        Editor()
+        f.rtBox.Text = "draft"
+        Answer("Yes")
+        f.btnNeukládat.PerformClick()
+        Assert.AreEqual("Opravdu chcete zahodit všechny změny?", LastSaid)
+        Assert.AreEqual("", f.rtBox.Text)
+    End Sub
+
+    <Test>
+    Public Sub J11_ClipboardRightClickMenuUndoAndRedo()
+        StartEditor()
+        f.rtBox.Text = "alpha beta"
+        f.rtBox.Select(0, 5)
+        f.KryptonButton20.PerformClick()
+        Assert.AreEqual("alpha", Clipboard.GetText())
+        f.rtBox.Select(6, 4)
+        f.KryptonButton17.PerformClick()
+        Assert.AreEqual("alpha ", f.rtBox.Text)
+        f.KryptonButton4.PerformClick()
+        Assert.AreEqual("alpha beta", f.rtBox.Text)
+        f.KryptonButton5.PerformClick()
+        Assert.AreEqual("alpha ", f.rtBox.Text)
+        f.rtBox.Select(0, 0)
+        f.KryptonButton18.PerformClick()
+        StringAssert.StartsWith("betaalpha", f.rtBox.Text)
+        f.KryptonButton19.PerformClick()
+        Assert.IsFalse(Clipboard.ContainsText())
+
+        f.rtBox.Text = "gamma delta"
+        f.rtBox.Select(0, 6)
+        Choose(f.KryptonContextMenuItem3)
+        f.rtBox.Select(5, 0)
+        Choose(f.KryptonContextMenuItem5)
+        f.rtBox.SelectAll()
+        Choose(f.KryptonContextMenuItem4)
+        Assert.AreEqual({"deltagamma", "deltagamma"}, {f.rtBox.Text.Trim(), Clipboard.GetText().Trim()})
+    End Sub
+
+    <Test>
+    Public Sub J12_FormattingButtonsFollowTheSelection()
+        StartEditor()
+        f.rtBox.Text = "abc def ghi"
+        f.rtBox.Select(0, 3)
+        f.KryptonButton7.PerformClick()
+        Assert.AreEqual("Tato akce vyžaduje aktivaci", LastSaid)
+        Assert.IsFalse(f.rtBox.SelectionFont.Bold)
+
+        Dim velikost = f.rtBox.SelectionFont.Size
+        f.KryptonButton14.PerformClick()
+        Assert.AreEqual(velikost + 1, f.rtBox.SelectionFont.Size)
+        f.KryptonButton15.PerformClick()
+        Assert.AreEqual(velikost, f.rtBox.SelectionFont.Size)
+        f.KryptonNumericUpDown1.Value = 20
+        Assert.AreEqual(20, f.rtBox.SelectionFont.Size)
+        Answer(Sub(d)
+                   Dim velikosti = Controls(Of ListBox)(d)(0)
+                   velikosti.SelectedIndex = velikosti.FindStringExact("12")
+                   Click(d, "OK")
+               End Sub)
+        f.KryptonButton13.PerformClick()
+        Assert.AreEqual(12, f.rtBox.SelectionFont.Size)
+        Answer(Sub(d)
+                   '//Vzorek 56 dialogu barev v Mono je červená
+                   Raise(Controls(Of Control)(d).Where(Function(c) c.GetType().Name = "SmallColorControl")(56), "OnClick", EventArgs.Empty)
+                   Click(d, "OK")
+               End Sub)
+        f.KryptonColorButton1.PerformClick()
+        Assert.AreEqual(Color.Red.ToArgb(), f.rtBox.SelectionColor.ToArgb())
+
+        f.KryptonButton9.PerformClick()
+        Assert.AreEqual(FontStyle.Italic, f.rtBox.SelectionFont.Style)
+        f.KryptonButton11.PerformClick()
+        Assert.AreEqual(FontStyle.Underline, f.rtBox.SelectionFont.Style)
+        For Each zarovnání In {(f.KryptonButton8, HorizontalAlignment.Center), (f.KryptonButton10, HorizontalAlignment.Right), (f.KryptonButton6, HorizontalAlignment.Left)}
+            zarovnání.Item1.PerformClick()
+            Assert.AreEqual(zarovnání.Item2, f.rtBox.SelectionAlignment)
+        Next
+
+        f.rtBox.Select(5, 0)
+        Raise(f.rtBox, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+        Assert.AreEqual({False, True, False}, {f.KryptonButton11.Checked, f.KryptonButton6.Checked, f.KryptonButton8.Checked})
+        Assert.AreEqual(velikost, f.KryptonNumericUpDown1.Value)
+        f.rtBox.Select(0, 2)
+        Raise(f.rtBox, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+        Assert.IsTrue(f.KryptonButton11.Checked)
+        Assert.AreEqual(12, f.KryptonNumericUpDown1.Value)
+
+        f.rtBox.Select(8, 3)
+        f.CopyToolStripMenuItem.PerformClick()
+        Assert.AreEqual("Tato akce vyžaduje aktivaci", LastSaid)
+        f.PasteToolStripMenuItem.PerformClick()
+        Assert.AreEqual(FontStyle.Italic, f.rtBox.SelectionFont.Style)
+        f.CutToolStripMenuItem.PerformClick()
+        Assert.AreEqual(FontStyle.Underline, f.rtBox.SelectionFont.Style)
+        Said.Clear()
+        f.TiskToolStripMenuItem.PerformClick()
+        Assert.AreEqual("Tato akce vyžaduje aktivaci", LastSaid)
+
+        DemoActivate()
+        f.KryptonButton7.PerformClick()
+        Assert.AreEqual(FontStyle.Bold, f.rtBox.SelectionFont.Style)
+        f.CopyToolStripMenuItem.PerformClick()
+        Assert.AreEqual(FontStyle.Regular, f.rtBox.SelectionFont.Style)
+
+        f.rtBox.Select(0, 4)
+        f.KryptonButton17.PerformClick()
+        f.KryptonButton4.PerformClick()
+        f.VpředToolStripMenuItem.PerformClick()
+        Assert.AreEqual("def ghi", f.rtBox.Text)
+    End Sub
+
+    <Test>
+    Public Sub J13_StylePresetIsSavedPreviewedAndApplied()
+        StartEditor()
+        f.rtBox.Text = "abc def"
+        f.rtBox.Select(0, 3)
+        f.KryptonButton9.PerformClick()
+        f.KryptonNumericUpDown1.Value = 14
+        f.numStyl.Value = 3
+        f.KryptonCheckButton11.PerformClick()
+        Dim ini As New workIni.IniReader(Me.Ini)
+        Assert.AreEqual({"True", "False", "14"}, {ini.ReadString("Style03", "Italic", ""), ini.ReadString("Style03", "Bold", ""), ini.ReadString("Style03", "Size", "")})
+
+        Raise(f.KryptonCheckButton8, "OnMouseEnter", EventArgs.Empty)
+        Assert.AreEqual("AaBb3", f.lblNáhledStylu.Text)
+        Assert.AreEqual(FontStyle.Italic, f.lblNáhledStylu.StateCommon.ShortText.Font.Style)
+        Assert.AreEqual(14, f.lblNáhledStylu.StateCommon.ShortText.Font.Size)
+
+        f.rtBox.Select(4, 3)
+        f.KryptonCheckButton8.PerformClick()
+        Assert.AreEqual(FontStyle.Italic, f.rtBox.SelectionFont.Style)
+        Assert.AreEqual(14, f.rtBox.SelectionFont.Size)
+
+        Raise(f.KryptonLinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
+        Assert.AreEqual("Styl formátování pracuje pouze s výchozím druhem písma", LastSaid)
+    End Sub
+
+    <Test>
+    Public Sub J14_InsertDateAndDiaryHeaderAtTheCaret()
+        StartEditor()
+        ActivateWindow()
+        f.rtBox.Text = "x"
+        f.rtBox.Select(1, 0)
+        Choose(f.cmiVložitDatum)
+        Pump()
+        Assert.AreEqual("x " & CStr(Today) & " ", f.rtBox.Text)
+
+        Choose(f.cmiVložitZáhlaví)
+        Assert.AreEqual("Tato akce vyžaduje aktivaci", LastSaid)
+        DemoActivate()
+        ActivateWindow()
+        Choose(f.cmiVložitZáhlaví)
+        Pump()
+        Dim řádky = f.rtBox.Text.Split(ChrW(10))
+        StringAssert.StartsWith(CStr(Today), řádky(0))
+        Assert.AreEqual({"", "", "x " & CStr(Today) & " "}, řádky.Skip(1).ToArray())
+    End Sub
+
+    <Test>
+    Public Sub J15_SymbolNeedsActivationAndKeepsTheClipboard()
+        StartEditor()
+        f.rtBox.Text = "x"
+        f.KryptonContextMenuImageSelect1.SelectedIndex = 3
+        Assert.AreEqual("Tato akce vyžaduje aktivaci", LastSaid)
+
+        DemoActivate()
+        Clipboard.SetText("kept")
+        f.KryptonContextMenuImageSelect2.SelectedIndex = 4
+        Assert.AreEqual(-1, f.KryptonContextMenuImageSelect2.SelectedIndex)
+        Assert.AreEqual("kept", Clipboard.GetText())
+    End Sub
+
+    <Test>
+    Public Sub J16_PrintPageSetupAndPreviewOverSeveralPages()
+        StartEditor()
+        f.rtBox.Text = String.Join(vbLf, Enumerable.Range(1, 150).Select(Function(i) "line " & i))
+        f.KryptonButton12.PerformClick()
+        Assert.AreEqual("Tato akce vyžaduje aktivaci", LastSaid)
+
+        Answer("OK")
+        Choose(f.KryptonContextMenuItem1)
+        Dim okraje = f.PageSetupDialog1.PageSettings.Margins
+        Dim ini As New workIni.IniReader(Me.Ini)
+        Assert.AreEqual({CStr(okraje.Left / 0.394), CStr(okraje.Right / 0.394), CStr(okraje.Top / 0.394), CStr(okraje.Bottom / 0.394)},
+                        {"L", "R", "T", "B"}.Select(Function(k) ini.ReadString("PrintSet", k, "")).ToArray())
+
+        Dim stránky = 0
+        AddHandler f.PrintDocument1.PrintPage, Sub() stránky += 1
+        Answer(Sub(d)
+                   WaitFor(Function() stránky > 1)
+                   d.Close()
+               End Sub)
+        Choose(f.KryptonContextMenuItem2)
+        Assert.Greater(stránky, 1)
+
+        DemoActivate()
+        Dim náhled = stránky
+        stránky = 0
+        Answer("OK")
+        f.KryptonButton12.PerformClick()
+        Assert.AreEqual(náhled, stránky)
+    End Sub
+
+    <Test>
+    Public Sub J17_NoteDetailsShowCharactersSizeAndLastChange()
+        Dim cesta = Note("Práce", "Úkol", New String("a"c, 4987))
+        Dim změněno = New Date(2025, 3, 4, 5, 6, 7)
+        File.SetLastWriteTime(cesta, změněno)
+        StartEditor()
+        f.cbSkupina.Text = "Práce"
+        f.cbPoznámka.Text = "Úkol"
+        f.KryptonCheckButton12.PerformClick()
+        Assert.IsTrue(f.KryptonGroup23.Visible)
+        Assert.AreEqual({"4987", "4.88 kB", CStr(změněno)}, {f.lblDetailZnaky.Text, f.lblDetailVelikost.Text, f.lblDetailZměněno.Text})
+        f.KryptonButton39.PerformClick()
+        Assert.IsFalse(f.KryptonGroup23.Visible)
+        Assert.IsFalse(f.KryptonCheckButton12.Checked)
+    End Sub
+
+    <Test>
+    Public Sub J18_PinnedNotesOpenAndPanelsFold()
+        Note("Práce", "Úkol", "pinned")
+        File.AppendAllText(Ini, "[JumpList]" & vbCrLf & "Item2Sek=Práce" & vbCrLf & "Item2Poz=Úkol" & vbCrLf)
+        StartEditor()
+        Assert.IsFalse(f.btnJump1.Enabled)
+        Assert.IsTrue(f.btnJump2.Enabled)
+        Assert.AreEqual("Práce\Úkol.rtf", f.btnJump2.Text)
+
+        Dim výšky As New List(Of Integer)
+        AddHandler f.KryptonGroup11.SizeChanged, Sub() výšky.Add(f.KryptonGroup11.Height)
+        AddHandler f.panPísmo.SizeChanged, Sub() výšky.Add(f.panPísmo.Height)
+        f.chbEfects.Checked = True
+        f.chbPřipíchnuté.PerformClick()
+        Assert.AreEqual({169, 110, 90, 85, 81}, výšky.Skip(výšky.Count - 5))
+        výšky.Clear()
+        f.chbPřipíchnuté.PerformClick()
+        Assert.AreEqual({260, 319, 339, 345, 349}, výšky)
+        výšky.Clear()
+        f.chbEfects.Checked = False
+        f.chbPísmoExtended.PerformClick()
+        f.chbPísmoExtended.PerformClick()
+        Assert.AreEqual({243, 81}, výšky)
+
+        f.btnJump2.PerformClick()
+        Assert.AreEqual({"Práce", "Úkol", "pinned"}, {f.cbSkupina.Text, f.cbPoznámka.Text, f.rtBox.Text.Trim()})
+    End Sub
+
+    <Test>
+    Public Sub J19_PreviewWindowBesideTheMainWindow()
+        Note("Práce", "Úkol", "preview text")
+        StartEditor()
+        f.KryptonCheckButton1.PerformClick()
+        Dim náhled = Application.OpenForms.OfType(Of Form2)().Single()
+        Assert.AreEqual({f.Right, f.Top, f.Height}, {náhled.Left, náhled.Top, náhled.Height})
+        CollectionAssert.AreEqual({"Práce"}, náhled.cbSkupina.Items)
+        náhled.cbSkupina.Text = "Práce"
+        náhled.cbPoznámka.Text = "Úkol"
+        Assert.AreEqual("preview text", náhled.rtNáhled.Text.Trim())
+        f.KryptonCheckButton1.PerformClick()
+        Assert.IsTrue(náhled.IsDisposed)
+    End Sub
+
+End Class
