@@ -254,6 +254,12 @@ Public Class EditorTests
         Choose(f.cmiVložitDatum)
         Pump()
         Assert.AreEqual("x " & CStr(Today) & " ", f.rtBox.Text)
+        f.rtBox.Text = "x"
+        f.rtBox.Select(1, 0)
+        Choose(f.cmiVložitCas)
+        Pump()
+        StringAssert.IsMatch("^x \d+:\d\d:\d\d $", f.rtBox.Text)
+        f.rtBox.Text = "x"
 
         Choose(f.cmiVložitZáhlaví)
         Assert.AreEqual("Tato akce vyžaduje aktivaci", LastSaid)
@@ -263,7 +269,9 @@ Public Class EditorTests
         Pump()
         Dim řádky = f.rtBox.Text.Split(ChrW(10))
         StringAssert.StartsWith(CStr(Today), řádky(0))
-        Assert.AreEqual({"", "", "x " & CStr(Today) & " "}, řádky.Skip(1).ToArray())
+        Assert.AreEqual({"", "", "x"}, řádky.Skip(1).ToArray())
+        StringAssert.IsMatch("\d+:\d\d:\d\d$", řádky(0))
+        Assert.AreEqual(f.rtBox.GetFirstCharIndexFromLine(1), f.rtBox.SelectionStart)
     End Sub
 
     <Test>
