@@ -302,14 +302,24 @@ Public Class EditorTests
         Assert.AreEqual({CStr(okraje.Left / 0.394), CStr(okraje.Right / 0.394), CStr(okraje.Top / 0.394), CStr(okraje.Bottom / 0.394)},
                         {"L", "R", "T", "B"}.Select(Function(k) ini.ReadString("PrintSet", k, "")).ToArray())
 
+        '//Kde po každé stránce tisk pokračuje (checkPrint): celé řádky, nic vynechaného ani dvakrát
         Dim stránky = 0
-        AddHandler f.PrintDocument1.PrintPage, Sub() stránky += 1
+        Dim konce As New List(Of Integer)
+        Dim checkPrint = GetType(Form1).GetField("checkPrint", BindingFlags.NonPublic Or BindingFlags.Instance)
+        AddHandler f.PrintDocument1.PrintPage, Sub()
+                                                    stránky += 1
+                                                    konce.Add(checkPrint.GetValue(f))
+                                                End Sub
         Answer(Sub(d)
-                   WaitFor(Function() stránky > 1)
+                   WaitFor(Function() stránky > 1 AndAlso konce.Last() = f.rtBox.TextLength)
                    d.Close()
                End Sub)
         Choose(f.KryptonContextMenuItem2)
         Assert.Greater(stránky, 1)
+        For i = 0 To konce.Count - 2
+            Assert.Greater(konce(i), If(i = 0, 0, konce(i - 1)))
+            Assert.AreEqual(ChrW(10), f.rtBox.Text(konce(i) - 1))
+        Next
 
         DemoActivate()
         Dim náhled = stránky
