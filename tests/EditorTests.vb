@@ -277,6 +277,7 @@ Public Class EditorTests
     <Test>
     Public Sub J15_SymbolNeedsActivationAndKeepsTheClipboard()
         StartEditor()
+        Assert.AreEqual({35, 35}, {f.ImageList1.Images.Count, f.ImageList2.Images.Count})
         f.rtBox.Text = "x"
         f.KryptonContextMenuImageSelect1.SelectedIndex = 3
         Assert.AreEqual("Tato akce vyžaduje aktivaci", LastSaid)
