@@ -23,14 +23,6 @@ Public Class EditorTests
         Return cesta
     End Function
 
-    '//Text poznámky, jak ho uložil editor
-    Private Shared Function TextIn(cesta As String) As String
-        Using r As New RichTextBox
-            r.LoadFile(cesta, RichTextBoxStreamType.RichText)
-            Return r.Text.Trim()
-        End Using
-    End Function
-
     '//Volba položky v nabídce Krypton (stand-in ji ukazuje jako ContextMenuStrip)
     Private Shared Sub Choose(item As Object)
         CType(item.GetType().GetField("ClickEvent", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(item), [Delegate]).DynamicInvoke(item, EventArgs.Empty)
@@ -71,7 +63,7 @@ Public Class EditorTests
         f.txPozn.Text = "Úkol"
         f.KryptonButton21.PerformClick()
         Dim cesta = Path.Combine(Notes, "Práce", "Úkol.rtf")
-        Assert.AreEqual("first", TextIn(cesta))
+        Assert.AreEqual("first", RtfText(cesta))
         Assert.AreEqual("", f.rtBox.Text)
         Assert.IsFalse(f.panSave.Visible)
 
@@ -80,7 +72,7 @@ Public Class EditorTests
         Answer("Yes")
         f.KryptonButton21.PerformClick()
         StringAssert.StartsWith("Poznámka s tímto názvem v zadané sekci již existuje", LastSaid)
-        Assert.AreEqual("second", TextIn(cesta))
+        Assert.AreEqual("second", RtfText(cesta))
     End Sub
 
     <Test>
@@ -96,17 +88,17 @@ Public Class EditorTests
 
         f.rtBox.Text = "one edited"
         f.cbPoznámka.Text = "Plán"
-        Assert.AreEqual("one edited", TextIn(úkol))
+        Assert.AreEqual("one edited", RtfText(úkol))
         Assert.AreEqual("two", f.rtBox.Text.Trim())
 
         f.rtBox.Text = "two saved"
         f.btnUložit.PerformClick()
-        Assert.AreEqual("two saved", TextIn(plán))
+        Assert.AreEqual("two saved", RtfText(plán))
         Assert.AreEqual("two saved", f.rtBox.Text.Trim())
 
         f.rtBox.Text = "two left"
         f.XtraTabControl2.SelectedTabPage = f.TabHome
-        Assert.AreEqual("two left", TextIn(plán))
+        Assert.AreEqual("two left", RtfText(plán))
 
         Editor()
         f.rtBox.Text = "draft"
