@@ -86,12 +86,13 @@ Partial Public Class Form1
             Dim new1Poz As String = ""
             Dim eAt As Boolean = False
             My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & My.User.Name)
-            For i = 1 To My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\" & My.User.Name).Count
+            Dim volnéPoznámky = My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\" & My.User.Name)
+            For i = 1 To volnéPoznámky.Count
 
                 If My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\" & "Importováno") = False Then
                     My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\" & "Importováno")
                 End If
-                new1Poz = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\" & My.User.Name).Item(0)).Name
+                new1Poz = My.Computer.FileSystem.GetFileInfo(volnéPoznámky.Item(i - 1)).Name
                 lastPoz = My.Application.Info.DirectoryPath & "\" & My.User.Name & "\" & new1Poz
                 Try
                     My.Computer.FileSystem.MoveFile(lastPoz, My.Application.Info.DirectoryPath & "\" & My.User.Name & "\Importováno" & "\" & new1Poz, False)

@@ -44,11 +44,23 @@ Public Class StartTests
 
     <Test>
     Public Sub J03_LooseNotesOfOlderVersionMoveToImportovano()
-        Directory.CreateDirectory(Notes)
-        File.WriteAllText(Path.Combine(Notes, "stará.rtf"), "{\rtf1 x}")
-        Start()
-        Assert.IsFalse(File.Exists(Path.Combine(Notes, "stará.rtf")))
-        Assert.IsTrue(File.Exists(Path.Combine(Notes, "Importováno", "stará.rtf")))
+        Dim volné = {"Porada", "Nákup", "Beta", "Deník", "Agenda"}
+        Directory.CreateDirectory(Path.Combine(Notes, "Importováno"))
+        For Each n In volné
+            File.WriteAllText(Path.Combine(Notes, n & ".rtf"), "{\rtf1 " & n & "}")
+        Next
+        '//Poznámku stejného jména import nepřepíše; ostatní přesune
+        File.WriteAllText(Path.Combine(Notes, "Importováno", "Nákup.rtf"), "{\rtf1 už}")
+        For i = 1 To 2
+            Start()
+            Assert.AreEqual({"Nepodařilo se importovat některé poznámky ze starší verze"}, Said.ToArray())
+            Assert.AreEqual({"Nákup.rtf"}, Directory.GetFiles(Notes).Select(Function(s) Path.GetFileName(s)).ToArray())
+            For Each n In volné
+                Assert.AreEqual("{\rtf1 " & If(n = "Nákup", "už", n) & "}", File.ReadAllText(Path.Combine(Notes, "Importováno", n & ".rtf")))
+            Next
+            f.Close()
+            Said.Clear()
+        Next
     End Sub
 
     <Test>
