@@ -270,7 +270,7 @@ Partial Public Class Form1
 
     Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
         Try
-            System.Diagnostics.Process.Start("http:\\notes.example")
+            Process.Start("http:\\notes.example")
             Exit Sub
         Catch ex As System.Exception
         End Try
@@ -278,7 +278,7 @@ Partial Public Class Form1
 
     Private Sub KryptonButton2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
         Try
-            System.Diagnostics.Process.Start("mailto:" & "info@notes.example")
+            Process.Start("mailto:" & "info@notes.example")
         Catch ex As System.Exception
             KryptonMessageBox.Show("Nelze spustit asociovaný program pro příkaz ""mailto:""", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -35,13 +35,19 @@ Public Class BackupTests
         OpenBackup()
         f.KryptonButton32.PerformClick()
         Assert.AreEqual("Nejprve vyberte zálohu, kterou chcete otevřít", LastSaid)
-        '//Bez programu, který by soubor otevřel, systém odmítne a program to oznámí
         f.listZálohy.SelectedIndex = 0
+        Dim otevřeno = Opener()
         f.KryptonButton32.PerformClick()
-        Dim said1 = Said.Count
-        Assert.That(Said.Skip(1), Has.All.StartsWith("Vyskytla se chyba při otevírání zvolené zálohy:"))
         f.KryptonButton31.PerformClick()
-        Assert.That(Said.Skip(said1), Has.All.StartsWith("Vyskytla se chyba při otevírání skupin poznámek:"))
+        CollectionAssert.AreEquivalent({Path.Combine(Backups, "2025.1.2 3-4-5-6.zip"), Notes}, Opened(otevřeno, 2))
+        Assert.AreEqual(1, Said.Count)
+        '//Bez programu, který by soubor otevřel, systém odmítne a program to oznámí
+        Opener(False)
+        f.KryptonButton32.PerformClick()
+        StringAssert.StartsWith("Vyskytla se chyba při otevírání zvolené zálohy:", LastSaid)
+        f.KryptonButton31.PerformClick()
+        StringAssert.StartsWith("Vyskytla se chyba při otevírání skupin poznámek:", LastSaid)
+        Assert.AreEqual(3, Said.Count)
     End Sub
 
     <Test>

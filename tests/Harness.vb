@@ -50,6 +50,7 @@ Public MustInherit Class FormTest
 
     <TearDown>
     Public Sub Finish()
+        Opener(False)
         If f IsNot Nothing AndAlso Not f.IsDisposed Then
             Answer("No", "OK")
             f.Close()
@@ -160,6 +161,29 @@ Public MustInherit Class FormTest
             r.LoadFile(soubor, RichTextBoxStreamType.RichText)
             Return r.Text.TrimEnd()
         End Using
+    End Function
+
+    '//Dá na začátek PATH (nebo z něj vezme) skript xdg-open, který zapíše, co dostal, do souboru
+    Protected Function Opener(Optional zapnout As Boolean = True) As String
+        Dim složka = Path.Combine(App, "test", User & "-opener")
+        Dim cesta = Environment.GetEnvironmentVariable("PATH").Replace(složka & ":", "")
+        If zapnout Then
+            Directory.CreateDirectory(složka)
+            File.Delete(Path.Combine(složka, "opened"))
+            File.WriteAllText(Path.Combine(složka, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$#:$1"" >> """ & složka & "/opened""" & vbLf)
+            System.Diagnostics.Process.Start("chmod", "+x """ & Path.Combine(složka, "xdg-open") & """").WaitForExit()
+            cesta = složka & ":" & cesta
+        End If
+        Environment.SetEnvironmentVariable("PATH", cesta)
+        Return Path.Combine(složka, "opened")
+    End Function
+
+    '//Co skript xdg-open dostal: počkat, až zapíše n řádků, a každý musí být jeden argument
+    Protected Function Opened(soubor As String, n As Integer) As String()
+        WaitFor(Function() File.Exists(soubor) AndAlso File.ReadAllLines(soubor).Length >= n)
+        Dim řádky = File.ReadAllLines(soubor)
+        Assert.That(řádky, Has.All.StartsWith("1:"))
+        Return řádky.Select(Function(r) r.Substring(2)).ToArray()
     End Function
 
     '//Poslední zpráva, kterou program ukázal

@@ -76,9 +76,15 @@ Public Class HomeTests
     <Test>
     Public Sub J08_LinksAreHandedToTheSystemAndMailSaysWhenNothingOpensIt()
         Start()
+        Dim otevřeno = Opener()
         f.KryptonButton37.PerformClick()
         f.XtraTabControl2.SelectedTabPage = f.TabAbout
         f.KryptonButton1.PerformClick()
+        f.KryptonButton3.PerformClick()
+        f.KryptonButton2.PerformClick()
+        CollectionAssert.AreEquivalent({"http://notes-feedback.example/feedback.aspx", "http://notes-web.example/", "http://notes.example", "mailto:info@notes.example"}, Opened(otevřeno, 4))
+        Assert.IsEmpty(Said)
+        Opener(False)
         f.KryptonButton3.PerformClick()
         Assert.IsEmpty(Said)
         f.KryptonButton2.PerformClick()
