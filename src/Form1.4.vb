@@ -255,7 +255,8 @@ Partial Public Class Form1
         Next
         ' CommandInputArg must be set before the tab is selected below, because the page-change
         ' handler reads it.
-        CommandInputArg = argValue
+        ' Paths given with "/" are turned into the "\" that the rest of the program splits on.
+        CommandInputArg = argValue.Replace("/", "\")
 
         ' "actme" leaves the selected tab as it is.
         If CommandInputArg = "actme" Then

@@ -245,7 +245,7 @@ Partial Public Class Form1
         Me.WindowState = FormWindowState.Normal
     End Sub
 
-    Private Sub Form1_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
+    Private Sub Form1_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate, Me.Resize
         If Me.WindowState = FormWindowState.Minimized And ini.ReadString("General", "HideToSysTray", "False") Then
             niNotify.Visible = True
             Me.Hide()

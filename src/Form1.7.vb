@@ -306,6 +306,8 @@ Partial Public Class Form1
         Try
             PrintPreviewDialog1.Document = PrintDocument1
             PageSetupDialog1.Document = PrintDocument1
+            '//Mono nechá v dokumentu řadič posledního náhledu nebo tisku
+            PrintDocument1.PrintController = New Printing.StandardPrintController
             ' Divides by 2.666 and rounds into the Integer margin. Example: a stored 254 becomes
             ' 95 and the default 20 becomes 8.
             PageSetupDialog1.PageSettings.Margins.Left = ini.ReadInteger("PrintSet", "L", 20) / 2.666
@@ -327,6 +329,7 @@ Partial Public Class Form1
             Try
                 PrintDialog1.Document = PrintDocument1
                 PageSetupDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New Printing.StandardPrintController
                 PageSetupDialog1.PageSettings.Margins.Left = ini.ReadInteger("PrintSet", "L", 20) / 2.666
                 PageSetupDialog1.PageSettings.Margins.Right = ini.ReadInteger("PrintSet", "R", 20) / 2.666
                 PageSetupDialog1.PageSettings.Margins.Top = ini.ReadInteger("PrintSet", "T", 20) / 2.666

@@ -34,21 +34,6 @@ Public Class EditorTests
         c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
     End Sub
 
-    Private Declare Function XOpenDisplay Lib "libX11" (name As IntPtr) As IntPtr
-    Private Declare Function XDefaultRootWindow Lib "libX11" (display As IntPtr) As IntPtr
-    Private Declare Ansi Function XInternAtom Lib "libX11" (display As IntPtr, name As String, onlyIfExists As Boolean) As IntPtr
-    Private Declare Function XChangeProperty Lib "libX11" (display As IntPtr, window As IntPtr, prop As IntPtr, type As IntPtr, format As Integer, mode As Integer, ByRef data As IntPtr, count As Integer) As Integer
-    Private Declare Function XCloseDisplay Lib "libX11" (display As IntPtr) As Integer
-
-    '//Xvfb nemá správce oken: test za něj označí hlavní okno jako aktivní (_NET_ACTIVE_WINDOW),
-    '//jako po kliknutí uživatele do okna, aby SendKeys psal do editoru
-    Private Sub ActivateWindow()
-        Dim d = XOpenDisplay(IntPtr.Zero)
-        XChangeProperty(d, XDefaultRootWindow(d), XInternAtom(d, "_NET_ACTIVE_WINDOW", False), New IntPtr(33), 32, 0, f.Handle, 1)
-        XCloseDisplay(d)
-        Pump()
-    End Sub
-
     <Test>
     Public Sub J09_NewNoteSavesIntoItsGroupFolder()
         StartEditor()
@@ -239,31 +224,36 @@ Public Class EditorTests
 
     <Test>
     Public Sub J14_InsertDateAndDiaryHeaderAtTheCaret()
+        Dim cesta = Note("Deník", "Dnes", "x")
         StartEditor()
-        ActivateWindow()
-        f.rtBox.Text = "x"
+        f.cbSkupina.Text = "Deník"
+        f.cbPoznámka.Text = "Dnes"
+        '//Bez správce oken (jako pod xvfb-run) nemá X žádné aktivní okno
+        Assert.IsNull(Form.ActiveForm)
         f.rtBox.Select(1, 0)
         Choose(f.cmiVložitDatum)
         Pump()
         Assert.AreEqual("x " & CStr(Today) & " ", f.rtBox.Text)
-        f.rtBox.Text = "x"
-        f.rtBox.Select(1, 0)
         Choose(f.cmiVložitCas)
         Pump()
-        StringAssert.IsMatch("^x \d+:\d\d:\d\d $", f.rtBox.Text)
-        f.rtBox.Text = "x"
+        StringAssert.IsMatch("^x \S+  \d+:\d\d:\d\d $", f.rtBox.Text)
+        Choose(f.cmiVložitDatumČas)
+        Pump()
+        StringAssert.IsMatch("^x \S+  \d+:\d\d:\d\d  " & CStr(Today) & " \d+:\d\d:\d\d $", f.rtBox.Text)
+        Dim předtím = f.rtBox.Text
 
         Choose(f.cmiVložitZáhlaví)
         Assert.AreEqual("Tato akce vyžaduje aktivaci", LastSaid)
         DemoActivate()
-        ActivateWindow()
         Choose(f.cmiVložitZáhlaví)
         Pump()
         Dim řádky = f.rtBox.Text.Split(ChrW(10))
         StringAssert.StartsWith(CStr(Today), řádky(0))
-        Assert.AreEqual({"", "", "x"}, řádky.Skip(1).ToArray())
+        Assert.AreEqual({"", "", předtím}, řádky.Skip(1).ToArray())
         StringAssert.IsMatch("\d+:\d\d:\d\d$", řádky(0))
         Assert.AreEqual(f.rtBox.GetFirstCharIndexFromLine(1), f.rtBox.SelectionStart)
+        f.btnUložit.PerformClick()
+        Assert.AreEqual(f.rtBox.Text.TrimEnd(), RtfText(cesta))
     End Sub
 
     <Test>
@@ -303,23 +293,43 @@ Public Class EditorTests
                                                     stránky += 1
                                                     konce.Add(checkPrint.GetValue(f))
                                                 End Sub
-        Answer(Sub(d)
-                   WaitFor(Function() stránky > 1 AndAlso konce.Last() = f.rtBox.TextLength)
-                   d.Close()
-               End Sub)
-        Choose(f.KryptonContextMenuItem2)
+        '//Náhled ukáže všechny stránky (page_infos jeho ovládacího prvku) a nic nepošle tiskárně
+        Dim ukázáno = 0
+        Dim náhled = Sub()
+                         stránky = 0
+                         Answer(Sub(d)
+                                    Try
+                                        WaitFor(Function() stránky > 1 AndAlso konce.Last() = f.rtBox.TextLength)
+                                        Pump()
+                                        ukázáno = CType(GetType(PrintPreviewControl).GetField("page_infos", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f.PrintPreviewDialog1.PrintPreviewControl), Array).Length
+                                    Finally
+                                        d.Close()
+                                    End Try
+                                End Sub)
+                         f.PrintPreviewDialog1.Tag = Nothing
+                         Choose(f.KryptonContextMenuItem2)
+                         Assert.AreEqual(stránky, ukázáno)
+                     End Sub
+        Dim úlohy = Function() System.Diagnostics.Process.Start(New ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+        Dim předtím = úlohy()
+        náhled()
         Assert.Greater(stránky, 1)
         For i = 0 To konce.Count - 2
             Assert.Greater(konce(i), If(i = 0, 0, konce(i - 1)))
             Assert.AreEqual(ChrW(10), f.rtBox.Text(konce(i) - 1))
         Next
 
+        '//Tisk po náhledu pošle tiskárně jednu úlohu se všemi stránkami, náhled po tisku nic
         DemoActivate()
-        Dim náhled = stránky
+        Dim všechny = stránky
         stránky = 0
         Answer("OK")
         f.KryptonButton12.PerformClick()
-        Assert.AreEqual(náhled, stránky)
+        Assert.AreEqual(všechny, stránky)
+        náhled()
+        Assert.AreEqual(všechny, stránky)
+        Pump(1000)
+        Assert.AreEqual(předtím + 1, úlohy())
     End Sub
 
     <Test>

@@ -35,19 +35,27 @@ Public Class SettingsTests
     <Test>
     Public Sub J30_TrayIconClickBringsTheHiddenWindowBack()
         File.AppendAllText(Ini, "HideToSysTray=True" & vbCrLf)
-        Start()
-        '//Minimalizaci zde nemá kdo provést (Xvfb je bez správce oken): okno je skryté za ikonou,
-        '//jak ho nechá Form1_Deactivate
-        f.Hide()
-        f.ShowInTaskbar = False
-        f.niNotify.Visible = True
-        '//Klik na ikonu v oznamovací oblasti se zde udělat nedá, proto se vyvolá jeho událost
-        GetType(NotifyIcon).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.niNotify, {EventArgs.Empty})
-        Pump()
-        Assert.IsTrue(f.Visible)
-        Assert.AreEqual(FormWindowState.Normal, f.WindowState)
-        Assert.IsFalse(f.niNotify.Visible)
-        Assert.IsTrue(f.ShowInTaskbar)
+        '//Minimalizaci provede správce oken: openbox v displeji Xvfb, jen po dobu testu
+        Dim správce = System.Diagnostics.Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False})
+        Try
+            Start()
+            For i = 1 To 2
+                f.WindowState = FormWindowState.Minimized
+                WaitFor(Function() Not f.Visible)
+                Assert.IsTrue(f.niNotify.Visible)
+                Assert.IsFalse(f.ShowInTaskbar)
+                '//Klik na ikonu v oznamovací oblasti se zde udělat nedá, proto se vyvolá jeho událost
+                GetType(NotifyIcon).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.niNotify, {EventArgs.Empty})
+                Pump()
+                Assert.IsTrue(f.Visible)
+                Assert.AreEqual(FormWindowState.Normal, f.WindowState)
+                Assert.IsFalse(f.niNotify.Visible)
+                Assert.IsTrue(f.ShowInTaskbar)
+            Next
+        Finally
+            správce.Kill()
+            správce.WaitForExit()
+        End Try
     End Sub
 
 End Class

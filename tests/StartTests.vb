@@ -22,7 +22,7 @@ Public Class StartTests
     Public Sub J02_RtfFromCommandLineOpensInEditor()
         Directory.CreateDirectory(Path.Combine(Notes, "Práce"))
         File.WriteAllText(Path.Combine(Notes, "Práce", "Úkol.rtf"), "{\rtf1 uvnitr}")
-        Start(App & "\test\" & User & "\Práce\Úkol.rtf")
+        Start(Path.Combine(Notes, "Práce", "Úkol.rtf"))
         '//Neaktivovaný program se po startu vrátí na první kartu; uživatel pak otevře editor
         f.XtraTabControl2.SelectedTabPage = f.TabEditor
         Assert.AreEqual({"Práce", "Úkol", "uvnitr"}, {f.cbSkupina.Text, f.cbPoznámka.Text, f.rtBox.Text})
@@ -30,14 +30,14 @@ Public Class StartTests
 
         Directory.CreateDirectory(Path.Combine(App, "externí"))
         File.WriteAllText(Path.Combine(App, "externí", "Dopis.rtf"), "{\rtf1 venku}")
-        Start(App & "\externí\Dopis.rtf")
+        Start(Path.Combine(App, "externí", "Dopis.rtf"))
         f.XtraTabControl2.SelectedTabPage = f.TabEditor
         Assert.AreEqual({"Editor externího souboru rtf", "venku"}, {f.KryptonLabel40.Text, f.rtBox.Text})
         f.Close()
 
         '//Soubor zamčený jiným programem nejde přečíst
         Using zámek = File.Open(Path.Combine(App, "externí", "Dopis.rtf"), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
-            Start(App & "\externí\Dopis.rtf")
+            Start(Path.Combine(App, "externí", "Dopis.rtf"))
         End Using
         StringAssert.StartsWith("Poznámku nelze otevřít: ", LastSaid)
     End Sub

@@ -2,7 +2,8 @@ Namespace My
 
     ''' <summary>
     ''' Stand-in for My.Computer.Keyboard.SendKeys, which under Mono types ";" for ":" and ignores
-    ''' {UP}: it types the keys into the focused text box of the active window, "~" as Enter.
+    ''' {UP}: it types the keys into the focused text box of the active window (or, with no active
+    ''' window, of the window that holds the focus), "~" as Enter.
     ''' </summary>
     Partial Friend Class MyComputer
         Friend Shadows ReadOnly Property Keyboard As New Klávesnice
@@ -11,8 +12,9 @@ Namespace My
     Friend Class Klávesnice
 
         Friend Sub SendKeys(ByVal keys As String)
-            If Form.ActiveForm Is Nothing Then Exit Sub
-            Dim pole = TryCast(Form.ActiveForm.ActiveControl, TextBoxBase)
+            Dim okno = If(Form.ActiveForm, Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(o) o.ContainsFocus))
+            If okno Is Nothing Then Exit Sub
+            Dim pole = TryCast(okno.ActiveControl, TextBoxBase)
             If pole Is Nothing Then Exit Sub
             Dim i As Integer = 0
             Do While i < keys.Length
