@@ -191,6 +191,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Get
             Set(value As String)
                 _extraText = value
+                If owner.AutoSize Then owner.Size = owner.GetPreferredSize(Size.Empty)
                 owner.Invalidate()
             End Set
         End Property
@@ -363,7 +364,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
     End Class
 
-    ''' <summary>Shows Values.ExtraText after its text.</summary>
+    ''' <summary>Shows Values.ExtraText after its text; sizes itself to both unless AutoSize is False.</summary>
     Public Class KryptonLabel
         Inherits Label
         Public Property LabelStyle As LabelStyle
@@ -373,7 +374,13 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Sub New()
             StateCommon = New PaletteContent(Me)
             Values = New ContentValues(Me)
+            AutoSize = True
         End Sub
+
+        Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            If Values.ExtraText = "" Then Return MyBase.GetPreferredSize(proposedSize)
+            Return TextRenderer.MeasureText(Text & " " & Values.ExtraText, Font) + Padding.Size
+        End Function
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             If Values.ExtraText = "" Then
@@ -409,11 +416,24 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property GroupBackStyle As PaletteBackStyle
         Public Property GroupBorderStyle As PaletteBorderStyle
         Public ReadOnly Property StateCommon As PaletteDouble
-        Public ReadOnly Property Panel As New System.Windows.Forms.Panel With {.Dock = DockStyle.Fill}
+        Public ReadOnly Property Panel As New System.Windows.Forms.Panel
 
         Public Sub New()
             StateCommon = New PaletteDouble(Me)
             Controls.Add(Panel)
+        End Sub
+
+        ' Not docked: the designer adds the panel's anchored controls while the group's layout is
+        ' suspended, so the panel must take the group's size at once, not at the next layout.
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            Panel.Size = ClientSize
+            MyBase.OnSizeChanged(e)
+        End Sub
+
+        ' Scaling the form by its font scales the group and then the panel in it once more.
+        Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
+            Panel.Size = ClientSize
+            MyBase.OnLayout(levent)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -474,12 +494,17 @@ Namespace ComponentFactory.Krypton.Toolkit
         Inherits NumericUpDown
     End Class
 
+    ''' <summary>Keeps the size the designer gives it.</summary>
     Public Class KryptonTrackBar
         Inherits TrackBar
         Public Property BackStyle As PaletteBackStyle
         Public Property DrawBackground As Boolean
         Public Property PaletteMode As PaletteMode
         Public Property TrackBarSize As PaletteTrackBarSize
+
+        Public Sub New()
+            AutoSize = False
+        End Sub
     End Class
 
     ''' <summary>Pops up a ContextMenuStrip built from its items.</summary>
@@ -573,6 +598,7 @@ Namespace ComponentFactory.Krypton.Toolkit
                                        End Sub
                 grid.Controls.Add(pick)
             Next
+            host.Size = grid.PreferredSize
             items.Add(host)
         End Sub
     End Class
