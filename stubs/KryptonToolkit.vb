@@ -202,6 +202,12 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateCommon As New PaletteForm
         Public ReadOnly Property StateInactive As New PaletteForm
         Private shownOnce As Boolean
+        Private showInTaskbarBeforeShown As Boolean = True
+
+        ' Mono puts a recreated window at its default place unless the start position is manual.
+        Public Sub New()
+            StartPosition = FormStartPosition.Manual
+        End Sub
 
         ' Windows raises Load once, before the form is first shown. Mono raises it again whenever it
         ' recreates the window, as a ShowInTaskbar change does, and Form1_Load would then reread
@@ -212,8 +218,20 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Protected Overrides Sub OnShown(e As EventArgs)
             shownOnce = True
+            MyBase.ShowInTaskbar = showInTaskbarBeforeShown
             MyBase.OnShown(e)
         End Sub
+
+        ' Mono recreates the window for a ShowInTaskbar change and, during Load, leaves the first
+        ' one on screen; a change before the form is shown waits until it is.
+        Public Shadows Property ShowInTaskbar As Boolean
+            Get
+                Return If(shownOnce, MyBase.ShowInTaskbar, showInTaskbarBeforeShown)
+            End Get
+            Set(value As Boolean)
+                If shownOnce Then MyBase.ShowInTaskbar = value Else showInTaskbarBeforeShown = value
+            End Set
+        End Property
     End Class
 
     Public Class KryptonManager
@@ -507,7 +525,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
     End Class
 
-    ''' <summary>Pops up a ContextMenuStrip built from its items.</summary>
+    ''' <summary>Pops up a ContextMenuStrip built from its items, disposed once it has closed.</summary>
     Public Class KryptonContextMenu
         Inherits Component
         Public ReadOnly Property Items As New List(Of KryptonContextMenuItemBase)
@@ -517,6 +535,9 @@ Namespace ComponentFactory.Krypton.Toolkit
             For Each item As KryptonContextMenuItemBase In Items
                 item.AddTo(strip.Items)
             Next
+            ' Left undisposed, Mono's finalizer disposes the strip's controls at exit and crashes.
+            ' Disposed after the click that closed it has been handled.
+            AddHandler strip.Closed, Sub() strip.BeginInvoke(New MethodInvoker(AddressOf strip.Dispose))
             strip.Show(screenRect.Left, screenRect.Bottom)
         End Sub
     End Class

@@ -13,8 +13,6 @@ Public MustInherit Class FormTest
 
     Protected Shared ReadOnly App As String = Path.GetDirectoryName(GetType(Form1).Assembly.Location)
     Protected f As Form1
-    '//Poloha okna po Form1_Load (Mono pod Xvfb ji u okna z vlákna testů později posune)
-    Protected LoadedAt As Point
     Protected WasDisabled As Boolean
     Protected User As String
     '//Texty dialogů, které program ukázal, a odpovědi, které na ně test dá (text tlačítka nebo akce)
@@ -75,7 +73,6 @@ Public MustInherit Class FormTest
         Thread.CurrentPrincipal = New GenericPrincipal(New GenericIdentity("test\" & User), Nothing)
         f = Global.Gold_MyMemory.My.MyProject.Forms.Form1
         f.Show()
-        LoadedAt = f.Location
         Pump(300)
         WasDisabled = Not f.Enabled
         WaitFor(Function() f.Enabled, 40)

@@ -1,5 +1,26 @@
+Imports System.Runtime.InteropServices
+
 Public Class StartTests
     Inherits FormTest
+
+    Private Declare Function XOpenDisplay Lib "libX11" (name As IntPtr) As IntPtr
+    Private Declare Function XDefaultRootWindow Lib "libX11" (display As IntPtr) As IntPtr
+    Private Declare Function XQueryTree Lib "libX11" (display As IntPtr, window As IntPtr, ByRef root As IntPtr, ByRef parent As IntPtr, ByRef children As IntPtr, ByRef count As Integer) As Integer
+    Private Declare Function XFetchName Lib "libX11" (display As IntPtr, window As IntPtr, ByRef name As IntPtr) As Integer
+    Private Declare Function XCloseDisplay Lib "libX11" (display As IntPtr) As Integer
+
+    '//Počet oken na obrazovce (dětí kořenového okna X) s tímto názvem
+    Private Shared Function WindowsNamed(title As String) As Integer
+        Dim display = XOpenDisplay(IntPtr.Zero), root, parent, children As IntPtr, count As Integer
+        XQueryTree(display, XDefaultRootWindow(display), root, parent, children, count)
+        Dim found = 0
+        For i = 0 To count - 1
+            Dim name As IntPtr
+            If XFetchName(display, Marshal.ReadIntPtr(children, i * IntPtr.Size), name) <> 0 AndAlso Marshal.PtrToStringAnsi(name) = title Then found += 1
+        Next
+        XCloseDisplay(display)
+        Return found
+    End Function
 
     <Test>
     Public Sub J01_StartOpensSixTabsWithSettingsAndStatistics()
@@ -8,7 +29,9 @@ Public Class StartTests
         File.AppendAllText(Ini, "LocX=40" & vbCrLf & "LocY=30" & vbCrLf & "SizX=700" & vbCrLf & "SizY=500" & vbCrLf & "Opac=85" & vbCrLf & "OnTop=True" & vbCrLf & "OnTask=False" & vbCrLf & "[Stat]" & vbCrLf & "StSum=4" & vbCrLf & "StLast=1.1.2026" & vbCrLf)
         Start()
         Assert.AreEqual({"TabHome", "TabEditor", "TabManager", "TabBackup", "TabSettings", "TabAbout"}, f.XtraTabControl2.TabPages.Cast(Of TabPage).Select(Function(p) p.Name).ToArray())
-        Assert.AreEqual(New Point(40, 30), LoadedAt)
+        '//Bez ikony na hlavním panelu (OnTask=False) zůstane okno, kde bylo uloženo, a jen jedno
+        Assert.AreEqual(New Point(40, 30), f.Location)
+        Assert.AreEqual(1, WindowsNamed(f.Text))
         Assert.AreEqual(New Size(700, 500), f.Size)
         Assert.AreEqual(0.85, f.Opacity, 0.01)
         Assert.IsTrue(f.TopMost)
