@@ -202,7 +202,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateCommon As New PaletteForm
         Public ReadOnly Property StateInactive As New PaletteForm
         Private shownOnce As Boolean
-        Private showInTaskbarBeforeShown As Boolean = True
+        Private heldShowInTaskbar As Boolean?
 
         ' Mono puts a recreated window at its default place unless the start position is manual.
         Public Sub New()
@@ -218,18 +218,19 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Protected Overrides Sub OnShown(e As EventArgs)
             shownOnce = True
-            MyBase.ShowInTaskbar = showInTaskbarBeforeShown
+            If heldShowInTaskbar.HasValue Then MyBase.ShowInTaskbar = heldShowInTaskbar.Value
+            heldShowInTaskbar = Nothing
             MyBase.OnShown(e)
         End Sub
 
         ' Mono recreates the window for a ShowInTaskbar change and, during Load, leaves the first
-        ' one on screen; a change before the form is shown waits until it is.
+        ' one on screen; a change between the window's creation and the first show waits for it.
         Public Shadows Property ShowInTaskbar As Boolean
             Get
-                Return If(shownOnce, MyBase.ShowInTaskbar, showInTaskbarBeforeShown)
+                Return If(heldShowInTaskbar, MyBase.ShowInTaskbar)
             End Get
             Set(value As Boolean)
-                If shownOnce Then MyBase.ShowInTaskbar = value Else showInTaskbarBeforeShown = value
+                If IsHandleCreated AndAlso Not shownOnce Then heldShowInTaskbar = value Else MyBase.ShowInTaskbar = value
             End Set
         End Property
     End Class
