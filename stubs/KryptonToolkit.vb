@@ -191,6 +191,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Get
             Set(value As String)
                 _extraText = value
+                If owner.AutoSize Then owner.Size = owner.GetPreferredSize(Size.Empty)
                 owner.Invalidate()
             End Set
         End Property
@@ -201,6 +202,12 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property StateCommon As New PaletteForm
         Public ReadOnly Property StateInactive As New PaletteForm
         Private shownOnce As Boolean
+        Private heldShowInTaskbar As Boolean?
+
+        ' Mono puts a recreated window at its default place unless the start position is manual.
+        Public Sub New()
+            StartPosition = FormStartPosition.Manual
+        End Sub
 
         ' Windows raises Load once, before the form is first shown. Mono raises it again whenever it
         ' recreates the window, as a ShowInTaskbar change does, and Form1_Load would then reread
@@ -211,8 +218,21 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Protected Overrides Sub OnShown(e As EventArgs)
             shownOnce = True
+            If heldShowInTaskbar.HasValue Then MyBase.ShowInTaskbar = heldShowInTaskbar.Value
+            heldShowInTaskbar = Nothing
             MyBase.OnShown(e)
         End Sub
+
+        ' Mono recreates the window for a ShowInTaskbar change and, during Load, leaves the first
+        ' one on screen; a change between the window's creation and the first show waits for it.
+        Public Shadows Property ShowInTaskbar As Boolean
+            Get
+                Return If(heldShowInTaskbar, MyBase.ShowInTaskbar)
+            End Get
+            Set(value As Boolean)
+                If IsHandleCreated AndAlso Not shownOnce Then heldShowInTaskbar = value Else MyBase.ShowInTaskbar = value
+            End Set
+        End Property
     End Class
 
     Public Class KryptonManager
@@ -363,7 +383,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
     End Class
 
-    ''' <summary>Shows Values.ExtraText after its text.</summary>
+    ''' <summary>Shows Values.ExtraText after its text; sizes itself to both unless AutoSize is False.</summary>
     Public Class KryptonLabel
         Inherits Label
         Public Property LabelStyle As LabelStyle
@@ -373,7 +393,13 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Sub New()
             StateCommon = New PaletteContent(Me)
             Values = New ContentValues(Me)
+            AutoSize = True
         End Sub
+
+        Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            If Values.ExtraText = "" Then Return MyBase.GetPreferredSize(proposedSize)
+            Return TextRenderer.MeasureText(Text & " " & Values.ExtraText, Font) + Padding.Size
+        End Function
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             If Values.ExtraText = "" Then
@@ -409,11 +435,24 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property GroupBackStyle As PaletteBackStyle
         Public Property GroupBorderStyle As PaletteBorderStyle
         Public ReadOnly Property StateCommon As PaletteDouble
-        Public ReadOnly Property Panel As New System.Windows.Forms.Panel With {.Dock = DockStyle.Fill}
+        Public ReadOnly Property Panel As New System.Windows.Forms.Panel
 
         Public Sub New()
             StateCommon = New PaletteDouble(Me)
             Controls.Add(Panel)
+        End Sub
+
+        ' Not docked: the designer adds the panel's anchored controls while the group's layout is
+        ' suspended, so the panel must take the group's size at once, not at the next layout.
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            Panel.Size = ClientSize
+            MyBase.OnSizeChanged(e)
+        End Sub
+
+        ' Scaling the form by its font scales the group and then the panel in it once more.
+        Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
+            Panel.Size = ClientSize
+            MyBase.OnLayout(levent)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -474,15 +513,20 @@ Namespace ComponentFactory.Krypton.Toolkit
         Inherits NumericUpDown
     End Class
 
+    ''' <summary>Keeps the size the designer gives it.</summary>
     Public Class KryptonTrackBar
         Inherits TrackBar
         Public Property BackStyle As PaletteBackStyle
         Public Property DrawBackground As Boolean
         Public Property PaletteMode As PaletteMode
         Public Property TrackBarSize As PaletteTrackBarSize
+
+        Public Sub New()
+            AutoSize = False
+        End Sub
     End Class
 
-    ''' <summary>Pops up a ContextMenuStrip built from its items.</summary>
+    ''' <summary>Pops up a ContextMenuStrip built from its items, disposed once it has closed.</summary>
     Public Class KryptonContextMenu
         Inherits Component
         Public ReadOnly Property Items As New List(Of KryptonContextMenuItemBase)
@@ -492,6 +536,9 @@ Namespace ComponentFactory.Krypton.Toolkit
             For Each item As KryptonContextMenuItemBase In Items
                 item.AddTo(strip.Items)
             Next
+            ' Left undisposed, Mono's finalizer disposes the strip's controls at exit and crashes.
+            ' Disposed after the click that closed it has been handled.
+            AddHandler strip.Closed, Sub() strip.BeginInvoke(New MethodInvoker(AddressOf strip.Dispose))
             strip.Show(screenRect.Left, screenRect.Bottom)
         End Sub
     End Class
@@ -573,6 +620,7 @@ Namespace ComponentFactory.Krypton.Toolkit
                                        End Sub
                 grid.Controls.Add(pick)
             Next
+            host.Size = grid.PreferredSize
             items.Add(host)
         End Sub
     End Class
