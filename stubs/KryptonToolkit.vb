@@ -211,9 +211,13 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         ' Windows raises Load once, before the form is first shown. Mono raises it again whenever it
         ' recreates the window, as a ShowInTaskbar change does, and Form1_Load would then reread
-        ' set.ini over the user's unsaved choices.
+        ' set.ini over the user's unsaved choices. Mono's own OnLoad still runs each time: it puts
+        ' the recreated form back into Application.OpenForms.
+        Public Shadows Event Load As EventHandler
+
         Protected Overrides Sub OnLoad(e As EventArgs)
-            If Not shownOnce Then MyBase.OnLoad(e)
+            MyBase.OnLoad(e)
+            If Not shownOnce Then RaiseEvent Load(Me, e)
         End Sub
 
         Protected Overrides Sub OnShown(e As EventArgs)

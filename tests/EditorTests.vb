@@ -225,6 +225,8 @@ Public Class EditorTests
     <Test>
     Public Sub J14_InsertDateAndDiaryHeaderAtTheCaret()
         Dim cesta = Note("Deník", "Dnes", "x")
+        '//Bez ikony na panelu úloh Mono okno po Load vytvoří znovu
+        File.AppendAllText(Ini, "OnTask=False" & vbCrLf)
         StartEditor()
         f.cbSkupina.Text = "Deník"
         f.cbPoznámka.Text = "Dnes"

@@ -39,7 +39,12 @@ Public Class SettingsTests
         Dim správce = System.Diagnostics.Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False})
         Try
             Start()
+            Dim jiné As New Form With {.Text = "jiné okno", .ShowInTaskbar = False}
             For i = 1 To 2
+                '//Okno minimalizované z panelu úloh, když je aktivní jiné okno (Deactivate nepřijde)
+                jiné.Show()
+                jiné.Activate()
+                WaitFor(Function() Form.ActiveForm Is jiné)
                 f.WindowState = FormWindowState.Minimized
                 WaitFor(Function() Not f.Visible)
                 Assert.IsTrue(f.niNotify.Visible)
@@ -52,6 +57,7 @@ Public Class SettingsTests
                 Assert.IsFalse(f.niNotify.Visible)
                 Assert.IsTrue(f.ShowInTaskbar)
             Next
+            jiné.Close()
         Finally
             správce.Kill()
             správce.WaitForExit()
