@@ -23,6 +23,21 @@ Public Class EditorTests
         Return cesta
     End Function
 
+    Private Const Věta = "ÁČĎÉĚÍŇÓŘŠŤÚŮÝŽ áčďéěíňóřšťúůýž"
+
+    '//Text editoru, zarovnání každého odstavce a formát prvních pěti znaků; kurzor pak na konec
+    Private Function Vzhled() As String
+        Dim r = f.rtBox
+        Dim zarovnání = Enumerable.Range(0, r.Text.Split(ChrW(10)).Length).Select(Function(i)
+                                                                                       r.Select(r.GetFirstCharIndexFromLine(i), 0)
+                                                                                       Return r.SelectionAlignment.ToString()
+                                                                                   End Function).ToList()
+        r.Select(0, 5)
+        Dim formát = r.SelectionFont.Style.ToString() & " " & r.SelectionFont.Size & " " & Hex(r.SelectionColor.ToArgb())
+        r.Select(r.TextLength, 0)
+        Return r.Text & "|" & String.Join(",", zarovnání) & "|" & formát
+    End Function
+
     '//Volba položky v nabídce Krypton (stand-in ji ukazuje jako ContextMenuStrip)
     Private Shared Sub Choose(item As Object)
         CType(item.GetType().GetField("ClickEvent", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(item), [Delegate]).DynamicInvoke(item, EventArgs.Empty)
@@ -37,7 +52,7 @@ Public Class EditorTests
     <Test>
     Public Sub J09_NewNoteSavesIntoItsGroupFolder()
         StartEditor()
-        f.rtBox.Text = "first"
+        f.rtBox.Text = Věta
         f.btnUložit.PerformClick()
         Assert.IsTrue(f.panSave.Visible)
         f.txSkup.Text = "Práce"
@@ -48,7 +63,7 @@ Public Class EditorTests
         f.txPozn.Text = "Úkol"
         f.KryptonButton21.PerformClick()
         Dim cesta = Path.Combine(Notes, "Práce", "Úkol.rtf")
-        Assert.AreEqual("first", RtfText(cesta))
+        Assert.AreEqual(Věta, RtfText(cesta))
         Assert.AreEqual("", f.rtBox.Text)
         Assert.IsFalse(f.panSave.Visible)
 
@@ -71,21 +86,48 @@ Public Class EditorTests
         f.cbPoznámka.Text = "Úkol"
         Assert.AreEqual("one", f.rtBox.Text.Trim())
 
-        f.rtBox.Text = "one edited"
+        '//Čeština, zarovnání na střed a vpravo, tučné, kurzíva, podtržení, velikost a barva
+        f.rtBox.Text = Věta & vbLf & "na střed" & vbLf & "vpravo"
+        f.rtBox.Select(f.rtBox.GetFirstCharIndexFromLine(1), 0)
+        f.rtBox.SelectionAlignment = HorizontalAlignment.Center
+        f.rtBox.Select(f.rtBox.GetFirstCharIndexFromLine(2), 0)
+        f.rtBox.SelectionAlignment = HorizontalAlignment.Right
+        f.rtBox.Select(0, 5)
+        f.rtBox.SelectionFont = New Font(f.rtBox.Font.FontFamily, 14, FontStyle.Bold Or FontStyle.Italic Or FontStyle.Underline)
+        f.rtBox.SelectionColor = Color.Red
+        Dim uložený = Vzhled()
         f.cbPoznámka.Text = "Plán"
-        Assert.AreEqual("one edited", RtfText(úkol))
+        Assert.AreEqual(Věta & vbLf & "na střed" & vbLf & "vpravo", RtfText(úkol))
         Assert.AreEqual("two", f.rtBox.Text.Trim())
+        f.cbPoznámka.Text = "Úkol"
+        Assert.AreEqual(uložený, Vzhled())
 
+        '//Uložit, pak změna uložená přechodem na jinou kartu, pak změna uložená zavřením
+        f.rtBox.Select(f.rtBox.TextLength, 0)
+        f.rtBox.SelectedText = " ů"
+        f.btnUložit.PerformClick()
+        f.rtBox.Select(f.rtBox.TextLength, 0)
+        f.rtBox.SelectedText = " ř"
+        f.XtraTabControl2.SelectedTabPage = f.TabHome
+        Editor()
+        f.cbSkupina.Text = "Práce"
+        f.cbPoznámka.Text = "Úkol"
+        StringAssert.EndsWith("vpravo ů ř", f.rtBox.Text)
+        f.rtBox.Select(f.rtBox.TextLength, 0)
+        f.rtBox.SelectedText = " ž"
+        uložený = Vzhled()
+        f.Close()
+        StartEditor()
+        f.cbSkupina.Text = "Práce"
+        f.cbPoznámka.Text = "Úkol"
+        Assert.AreEqual(uložený, Vzhled())
+
+        f.cbPoznámka.Text = "Plán"
         f.rtBox.Text = "two saved"
         f.btnUložit.PerformClick()
         Assert.AreEqual("two saved", RtfText(plán))
         Assert.AreEqual("two saved", f.rtBox.Text.Trim())
 
-        f.rtBox.Text = "two left"
-        f.XtraTabControl2.SelectedTabPage = f.TabHome
-        Assert.AreEqual("two left", RtfText(plán))
-
-        Editor()
         f.rtBox.Text = "draft"
         Answer("Yes")
         f.btnNeukládat.PerformClick()
