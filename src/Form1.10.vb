@@ -54,20 +54,25 @@ Partial Public Class Form1
         KryptonNumericUpDown1_ValueChanged_1(Nothing, Nothing)
 
 
-        ' Flags are only ever switched on. Any value other than the exact text "True" leaves that
-        ' button in the state it already had, so applying a preset does not clear formatting set
-        ' earlier.
+        ' Only the exact text "True" switches a style on. Any other value unchecks its button, as
+        ' the size step above has already cleared the style from the text.
         If ini.ReadString(styl, "Bold", "False") = "True" Then
             KryptonButton7.Checked = True
             KryptonButton7_Click(Nothing, Nothing)
+        Else
+            KryptonButton7.Checked = False
         End If
         If ini.ReadString(styl, "Italic", "False") = "True" Then
             KryptonButton9.Checked = True
             KryptonButton9_Click(Nothing, Nothing)
+        Else
+            KryptonButton9.Checked = False
         End If
         If ini.ReadString(styl, "Underline", "False") = "True" Then
             KryptonButton11.Checked = True
             KryptonButton11_Click(Nothing, Nothing)
+        Else
+            KryptonButton11.Checked = False
         End If
         ' The alignment flags are applied in the order left, right, centre. If a preset has more
         ' than one set, the last one applied wins.

@@ -40,22 +40,28 @@ Partial Public Class Form1
         ' apply even when the same size is already shown.
         KryptonNumericUpDown1_ValueChanged_1(Nothing, Nothing)
 
-        ' Only the exact string "True" turns an option on. A missing key or any other text leaves
-        ' the button as it was. Nothing here unchecks a button, so bold, italic or underline set
-        ' by an earlier preset stays on when this section says False.
+        ' Only the exact string "True" turns an option on. A missing key or any other text
+        ' unchecks bold, italic or underline, which the size step above has already cleared from
+        ' the text.
         If ini.ReadString(čKateg, "Bold", "False") = "True" Then
             ' Setting Checked from code does not raise Click, so the click handler is called
             ' directly after it.
             KryptonButton7.Checked = True
             KryptonButton7_Click(Nothing, Nothing)
+        Else
+            KryptonButton7.Checked = False
         End If
         If ini.ReadString(čKateg, "Italic", "False") = "True" Then
             KryptonButton9.Checked = True
             KryptonButton9_Click(Nothing, Nothing)
+        Else
+            KryptonButton9.Checked = False
         End If
         If ini.ReadString(čKateg, "Underline", "False") = "True" Then
             KryptonButton11.Checked = True
             KryptonButton11_Click(Nothing, Nothing)
+        Else
+            KryptonButton11.Checked = False
         End If
 
         ' The three alignment keys are checked independently, in the order left, right, centre. If
@@ -96,14 +102,20 @@ Partial Public Class Form1
         If ini.ReadString(čKateg, "Bold", "False") = "True" Then
             KryptonButton7.Checked = True
             KryptonButton7_Click(Nothing, Nothing)
+        Else
+            KryptonButton7.Checked = False
         End If
         If ini.ReadString(čKateg, "Italic", "False") = "True" Then
             KryptonButton9.Checked = True
             KryptonButton9_Click(Nothing, Nothing)
+        Else
+            KryptonButton9.Checked = False
         End If
         If ini.ReadString(čKateg, "Underline", "False") = "True" Then
             KryptonButton11.Checked = True
             KryptonButton11_Click(Nothing, Nothing)
+        Else
+            KryptonButton11.Checked = False
         End If
 
         If ini.ReadString(čKateg, "JuL", "False") = "True" Then
@@ -140,14 +152,20 @@ Partial Public Class Form1
         If ini.ReadString(čKateg, "Bold", "False") = "True" Then
             KryptonButton7.Checked = True
             KryptonButton7_Click(Nothing, Nothing)
+        Else
+            KryptonButton7.Checked = False
         End If
         If ini.ReadString(čKateg, "Italic", "False") = "True" Then
             KryptonButton9.Checked = True
             KryptonButton9_Click(Nothing, Nothing)
+        Else
+            KryptonButton9.Checked = False
         End If
         If ini.ReadString(čKateg, "Underline", "False") = "True" Then
             KryptonButton11.Checked = True
             KryptonButton11_Click(Nothing, Nothing)
+        Else
+            KryptonButton11.Checked = False
         End If
 
         If ini.ReadString(čKateg, "JuL", "False") = "True" Then
@@ -184,14 +202,20 @@ Partial Public Class Form1
         If ini.ReadString(čKateg, "Bold", "False") = "True" Then
             KryptonButton7.Checked = True
             KryptonButton7_Click(Nothing, Nothing)
+        Else
+            KryptonButton7.Checked = False
         End If
         If ini.ReadString(čKateg, "Italic", "False") = "True" Then
             KryptonButton9.Checked = True
             KryptonButton9_Click(Nothing, Nothing)
+        Else
+            KryptonButton9.Checked = False
         End If
         If ini.ReadString(čKateg, "Underline", "False") = "True" Then
             KryptonButton11.Checked = True
             KryptonButton11_Click(Nothing, Nothing)
+        Else
+            KryptonButton11.Checked = False
         End If
 
         If ini.ReadString(čKateg, "JuL", "False") = "True" Then
@@ -228,14 +252,20 @@ Partial Public Class Form1
         If ini.ReadString(čKateg, "Bold", "False") = "True" Then
             KryptonButton7.Checked = True
             KryptonButton7_Click(Nothing, Nothing)
+        Else
+            KryptonButton7.Checked = False
         End If
         If ini.ReadString(čKateg, "Italic", "False") = "True" Then
             KryptonButton9.Checked = True
             KryptonButton9_Click(Nothing, Nothing)
+        Else
+            KryptonButton9.Checked = False
         End If
         If ini.ReadString(čKateg, "Underline", "False") = "True" Then
             KryptonButton11.Checked = True
             KryptonButton11_Click(Nothing, Nothing)
+        Else
+            KryptonButton11.Checked = False
         End If
 
         If ini.ReadString(čKateg, "JuL", "False") = "True" Then
@@ -272,14 +302,20 @@ Partial Public Class Form1
         If ini.ReadString(čKateg, "Bold", "False") = "True" Then
             KryptonButton7.Checked = True
             KryptonButton7_Click(Nothing, Nothing)
+        Else
+            KryptonButton7.Checked = False
         End If
         If ini.ReadString(čKateg, "Italic", "False") = "True" Then
             KryptonButton9.Checked = True
             KryptonButton9_Click(Nothing, Nothing)
+        Else
+            KryptonButton9.Checked = False
         End If
         If ini.ReadString(čKateg, "Underline", "False") = "True" Then
             KryptonButton11.Checked = True
             KryptonButton11_Click(Nothing, Nothing)
+        Else
+            KryptonButton11.Checked = False
         End If
 
         If ini.ReadString(čKateg, "JuL", "False") = "True" Then
@@ -316,14 +352,20 @@ Partial Public Class Form1
         If ini.ReadString(čKateg, "Bold", "False") = "True" Then
             KryptonButton7.Checked = True
             KryptonButton7_Click(Nothing, Nothing)
+        Else
+            KryptonButton7.Checked = False
         End If
         If ini.ReadString(čKateg, "Italic", "False") = "True" Then
             KryptonButton9.Checked = True
             KryptonButton9_Click(Nothing, Nothing)
+        Else
+            KryptonButton9.Checked = False
         End If
         If ini.ReadString(čKateg, "Underline", "False") = "True" Then
             KryptonButton11.Checked = True
             KryptonButton11_Click(Nothing, Nothing)
+        Else
+            KryptonButton11.Checked = False
         End If
 
         If ini.ReadString(čKateg, "JuL", "False") = "True" Then
@@ -360,14 +402,20 @@ Partial Public Class Form1
         If ini.ReadString(čKateg, "Bold", "False") = "True" Then
             KryptonButton7.Checked = True
             KryptonButton7_Click(Nothing, Nothing)
+        Else
+            KryptonButton7.Checked = False
         End If
         If ini.ReadString(čKateg, "Italic", "False") = "True" Then
             KryptonButton9.Checked = True
             KryptonButton9_Click(Nothing, Nothing)
+        Else
+            KryptonButton9.Checked = False
         End If
         If ini.ReadString(čKateg, "Underline", "False") = "True" Then
             KryptonButton11.Checked = True
             KryptonButton11_Click(Nothing, Nothing)
+        Else
+            KryptonButton11.Checked = False
         End If
 
         If ini.ReadString(čKateg, "JuL", "False") = "True" Then

@@ -37,9 +37,9 @@ Partial Public Class Form1
                 Dim cesta3 As String
                 cesta = CommandInputArg
                 '//Odebrání .rtf
-                cesta = cesta.Remove(cesta.Length - 4, 4)
+                If cesta.Length >= 4 Then cesta = cesta.Remove(cesta.Length - 4, 4)
                 '//Zjištění, ve které složce soubor je
-                For i = 0 To cesta.Length
+                For i = 0 To cesta.Length - 1
                     If cesta(cesta.Length - 1 - i) = "\" Then
                         cesta2 = cesta.Substring(cesta.Length - i, i)
                         cesta = cesta.Remove(cesta.Length - i - 1, cesta2.Length + 1)
@@ -47,8 +47,8 @@ Partial Public Class Form1
                     End If
                 Next
                 ' Takes the last folder name of what remains. In the example this is "Group",
-                ' which is used as the group for the note.
-                For i = 0 To cesta.Length
+                ' which is used as the group for the note. A path without a folder leaves no group.
+                For i = 0 To cesta.Length - 1
                     If cesta(cesta.Length - 1 - i) = "\" Then
                         cesta3 = cesta.Substring(cesta.Length - i, i)
                         Exit For
@@ -258,8 +258,9 @@ Partial Public Class Form1
         ' Paths given with "/" are turned into the "\" that the rest of the program splits on.
         CommandInputArg = argValue.Replace("/", "\")
 
-        ' "actme" leaves the selected tab as it is.
+        ' "actme" leaves the selected tab as it is and is no file for the editor to open.
         If CommandInputArg = "actme" Then
+            CommandInputArg = ""
         ElseIf My.Computer.FileSystem.FileExists(CommandInputArg) = True Then
             XtraTabControl2.SelectedTabPage = TabEditor
         Else

@@ -300,6 +300,7 @@ Partial Public Class Form1
                 Me.Refresh()
             End If
         Catch ex As Exception
+            FileClose(1)
             btnStáhnouNovouVerzi.Visible = False
             panAktual.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255)
             Me.Refresh()
@@ -310,7 +311,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnStáhnouNovouVerzi_Click(sender As Object, e As EventArgs) Handles btnStáhnouNovouVerzi.Click
-        Dim wb = New WebBrowser()
+        Dim wb = nwebbrowser
         wb.Url = New Uri("http://notes-app.example/download/gmym.exe")
     End Sub
 

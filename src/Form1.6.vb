@@ -270,7 +270,7 @@ Partial Public Class Form1
 
     Private Sub KryptonButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton3.Click
         Try
-            Process.Start("http:\\notes.example")
+            Process.Start("http://notes.example")
             Exit Sub
         Catch ex As System.Exception
         End Try
@@ -286,6 +286,8 @@ Partial Public Class Form1
 
     Private Sub cbPoznámka_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbPoznámka.SelectedIndexChanged
         UložitPoznámku()
+        '//Nová poznámka čeká v panelu uložení, vybraná se nenačte přes ni
+        If panSave.Visible = True Then Exit Sub
         Try
             lokálníPoznámka(0, 1) = cbSkupina.SelectedItem
             lokálníPoznámka(1, 0) = cbPoznámka.SelectedItem

@@ -29,8 +29,8 @@ Partial Public Class Form1
         If txPozn.Text.Length < 4 Then povolitUlozeni = False
 
 
-        ' This prompt runs after the name checks, and its answer alone sets the flag.
-        If My.Computer.FileSystem.FileExists(apppath & "\" & My.User.Name & "\" & txSkup.Text & "\" & txPozn.Text & ".rtf") = True Then
+        ' This prompt runs after the name checks, and only for names that passed them.
+        If povolitUlozeni = True And My.Computer.FileSystem.FileExists(apppath & "\" & My.User.Name & "\" & txSkup.Text & "\" & txPozn.Text & ".rtf") = True Then
 
             If KryptonMessageBox.Show("Poznámka s tímto názvem v zadané sekci již existuje. Chcete jí přepsat?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 povolitUlozeni = True
@@ -223,26 +223,26 @@ Partial Public Class Form1
 
     Private Sub KryptonButton14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton14.Click
         Try
-            ' Uses the control's font family, not the selection's. A mixed selection (Nothing), a
-            ' size that reaches 0, or a size outside the up-down range throws, and the catch sets
-            ' 9 pt.
-            rtBox.SelectionFont = New Font(rtBox.Font.FontFamily, (rtBox.SelectionFont.Size) + 1)
-            ' Setting Value also raises ValueChanged, which applies the size again unless
-            ' zobrazeníVelikosti is set.
-            KryptonNumericUpDown1.Value = rtBox.SelectionFont.Size
+            ' Keeps the selection's family and style. A mixed selection (Nothing) or a size
+            ' outside the up-down range throws before the text changes, and the text stays as it is.
+            ' zobrazeníVelikosti keeps ValueChanged from applying the control's font family.
+            zobrazeníVelikosti = True
+            KryptonNumericUpDown1.Value = (rtBox.SelectionFont.Size) + 1
+            rtBox.SelectionFont = New Font(rtBox.SelectionFont.FontFamily, (rtBox.SelectionFont.Size) + 1, rtBox.SelectionFont.Style)
         Catch ex As Exception
-            rtBox.SelectionFont = New Font(rtBox.Font.FontFamily, (9))
         End Try
+        zobrazeníVelikosti = False
         rtBox.Focus()
     End Sub
 
     Private Sub KryptonButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton15.Click
         Try
-            rtBox.SelectionFont = New Font(rtBox.Font.FontFamily, (rtBox.SelectionFont.Size) - 1)
-            KryptonNumericUpDown1.Value = rtBox.SelectionFont.Size
+            zobrazeníVelikosti = True
+            KryptonNumericUpDown1.Value = (rtBox.SelectionFont.Size) - 1
+            rtBox.SelectionFont = New Font(rtBox.SelectionFont.FontFamily, (rtBox.SelectionFont.Size) - 1, rtBox.SelectionFont.Style)
         Catch ex As Exception
-            rtBox.SelectionFont = New Font(rtBox.Font.FontFamily, (9))
         End Try
+        zobrazeníVelikosti = False
         rtBox.Focus()
     End Sub
 
@@ -308,12 +308,12 @@ Partial Public Class Form1
             PageSetupDialog1.Document = PrintDocument1
             '//Mono nechá v dokumentu řadič posledního náhledu nebo tisku
             PrintDocument1.PrintController = New Printing.StandardPrintController
-            ' Divides by 2.666 and rounds into the Integer margin. Example: a stored 254 becomes
-            ' 95 and the default 20 becomes 8.
-            PageSetupDialog1.PageSettings.Margins.Left = ini.ReadInteger("PrintSet", "L", 20) / 2.666
-            PageSetupDialog1.PageSettings.Margins.Right = ini.ReadInteger("PrintSet", "R", 20) / 2.666
-            PageSetupDialog1.PageSettings.Margins.Top = ini.ReadInteger("PrintSet", "T", 20) / 2.666
-            PageSetupDialog1.PageSettings.Margins.Bottom = ini.ReadInteger("PrintSet", "B", 20) / 2.666
+            ' Multiplies by 0.394, undoing the page setup's division, and rounds into the Integer
+            ' margin. Example: a stored 254 becomes 100 and the default 20 becomes 8.
+            PageSetupDialog1.PageSettings.Margins.Left = ini.ReadInteger("PrintSet", "L", 20) * 0.394
+            PageSetupDialog1.PageSettings.Margins.Right = ini.ReadInteger("PrintSet", "R", 20) * 0.394
+            PageSetupDialog1.PageSettings.Margins.Top = ini.ReadInteger("PrintSet", "T", 20) * 0.394
+            PageSetupDialog1.PageSettings.Margins.Bottom = ini.ReadInteger("PrintSet", "B", 20) * 0.394
             PrintPreviewDialog1.ShowDialog()
         Catch ex As Exception
             KryptonMessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -330,10 +330,10 @@ Partial Public Class Form1
                 PrintDialog1.Document = PrintDocument1
                 PageSetupDialog1.Document = PrintDocument1
                 PrintDocument1.PrintController = New Printing.StandardPrintController
-                PageSetupDialog1.PageSettings.Margins.Left = ini.ReadInteger("PrintSet", "L", 20) / 2.666
-                PageSetupDialog1.PageSettings.Margins.Right = ini.ReadInteger("PrintSet", "R", 20) / 2.666
-                PageSetupDialog1.PageSettings.Margins.Top = ini.ReadInteger("PrintSet", "T", 20) / 2.666
-                PageSetupDialog1.PageSettings.Margins.Bottom = ini.ReadInteger("PrintSet", "B", 20) / 2.666
+                PageSetupDialog1.PageSettings.Margins.Left = ini.ReadInteger("PrintSet", "L", 20) * 0.394
+                PageSetupDialog1.PageSettings.Margins.Right = ini.ReadInteger("PrintSet", "R", 20) * 0.394
+                PageSetupDialog1.PageSettings.Margins.Top = ini.ReadInteger("PrintSet", "T", 20) * 0.394
+                PageSetupDialog1.PageSettings.Margins.Bottom = ini.ReadInteger("PrintSet", "B", 20) * 0.394
                 If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                     PrintDocument1.Print()
                 End If

@@ -3,9 +3,9 @@ Partial Public Class Form1
 
     Private Sub ContextMenuStrip1_Opening(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
         ' The standard strip only triggers the menu. It is closed, and the Krypton menu is shown
-        ' instead at a zero-size rectangle at screen point 1000,1000.
+        ' instead at a zero-size rectangle at the mouse pointer.
         ContextMenuStrip1.Close()
-        Dim kd As New Rectangle(1000, 1000, 0, 0)
+        Dim kd As New Rectangle(MousePosition.X, MousePosition.Y, 0, 0)
         cmRightClick.Show(kd)
     End Sub
     ' pro práci s poznámkami je nutná AKTIVACE
@@ -65,7 +65,11 @@ Partial Public Class Form1
             ' an empty name.
             Poznámka = Poznámka.Remove(0, 6)
             ' zjištění zdrojové skupiny
-            buňka = buňka.Substring(2, 2)
+            Try
+                buňka = buňka.Substring(2, 2)
+            Catch ex As Exception
+                buňka = ""
+            End Try
             If buňka <> " >" Then
                 Skupina = CType(lbManager.Items(lbManager.SelectedIndex - iO), String)
                 Exit For
@@ -79,7 +83,11 @@ Partial Public Class Form1
             ' MOD PŘESUN - (vstup/výstup)
             ' nová cesta: apppath & "\" & user & "\" & lbSekce.Items(lbSekce.SelectedIndex) & "\" & Poznámka & ".rtf"
             ' původní cesta: apppath & "\" & user & "\" & Skupina & "\" & Poznámka & ".rtf"
-            My.Computer.FileSystem.MoveFile((apppath & "\" & My.User.Name & "\" & Skupina & "\" & Poznámka & ".rtf"), (apppath & "\" & My.User.Name & "\" & lbSekce.Items(lbSekce.SelectedIndex) & "\" & Poznámka & ".rtf"))
+            Try
+                My.Computer.FileSystem.MoveFile((apppath & "\" & My.User.Name & "\" & Skupina & "\" & Poznámka & ".rtf"), (apppath & "\" & My.User.Name & "\" & lbSekce.Items(lbSekce.SelectedIndex) & "\" & Poznámka & ".rtf"))
+            Catch ex As Exception
+                ComponentFactory.Krypton.Toolkit.KryptonMessageBox.Show("Chyba při přesouvání poznámky: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         End If
 
         'obnova seznamu
@@ -112,7 +120,11 @@ Partial Public Class Form1
 
         'prevod na string
         buňka = CType(lbManager.Items(lbManager.SelectedIndex), String)
-        buňka = buňka.Substring(2, 2)
+        Try
+            buňka = buňka.Substring(2, 2)
+        Catch ex As Exception
+            buňka = ""
+        End Try
 
         If buňka <> " >" Then
             ComponentFactory.Krypton.Toolkit.KryptonMessageBox.Show("Pro přejmenování poznámky nelze vybrat ve stromu poznámek skupinu", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -152,9 +164,13 @@ Partial Public Class Form1
             '-------------------------------------
 
             ' MOD PŘEJMENOVÁNÍ
-            My.Computer.FileSystem.RenameFile((apppath & "\" & My.User.Name & "\" & Skupina & "\" & Poznámka & ".rtf"), tbNovýNázevPoznámky.Text & ".rtf")
-            ' smazání pole
-            tbNovýNázevPoznámky.Text = ""
+            Try
+                My.Computer.FileSystem.RenameFile((apppath & "\" & My.User.Name & "\" & Skupina & "\" & Poznámka & ".rtf"), tbNovýNázevPoznámky.Text & ".rtf")
+                ' smazání pole
+                tbNovýNázevPoznámky.Text = ""
+            Catch ex As Exception
+                ComponentFactory.Krypton.Toolkit.KryptonMessageBox.Show("Chyba při přejmenovávání poznámky: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         End If
         'OBNOVA SEZNAMU
         XtraTabControl2_SelectedPageChanged(Nothing, Nothing)
@@ -219,7 +235,11 @@ Partial Public Class Form1
 
         'prevod na string
         buňka = CType(lbManager.Items(lbManager.SelectedIndex), String)
-        buňka = buňka.Substring(2, 2)
+        Try
+            buňka = buňka.Substring(2, 2)
+        Catch ex As Exception
+            buňka = ""
+        End Try
 
         If buňka <> " >" Then
             ComponentFactory.Krypton.Toolkit.KryptonMessageBox.Show("Pro smazání poznámky nelze vybrat ve stromu poznámek skupinu", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -325,7 +345,11 @@ Partial Public Class Form1
             Poznámka = CType(lbJumList.Items(lbJumList.SelectedIndex), String)
             Poznámka = Poznámka.Remove(0, 6)
             ' zjištění skupiny poznámky
-            buňka = buňka.Substring(2, 2)
+            Try
+                buňka = buňka.Substring(2, 2)
+            Catch ex As Exception
+                buňka = ""
+            End Try
             If buňka <> " >" Then
                 Skupina = CType(lbJumList.Items(lbJumList.SelectedIndex - iO), String)
                 Exit For

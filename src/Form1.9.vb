@@ -359,7 +359,11 @@ Partial Public Class Form1
             nazevPoznamky = lbManager.Items(lbManager.SelectedIndex)
             nazevPoznamky = nazevPoznamky.Remove(0, 6)
 
-            řádek = řádek.Substring(2, 2)
+            Try
+                řádek = řádek.Substring(2, 2)
+            Catch ex As Exception
+                řádek = ""
+            End Try
             If řádek <> " >" Then
                 nalezenaSkupina = lbManager.Items(lbManager.SelectedIndex - i)
                 Exit For

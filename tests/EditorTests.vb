@@ -133,6 +133,13 @@ Public Class EditorTests
         f.btnNeukládat.PerformClick()
         Assert.AreEqual("Opravdu chcete zahodit všechny změny?", LastSaid)
         Assert.AreEqual("", f.rtBox.Text)
+
+        '//Nová poznámka, kterou chce uživatel uložit, zůstane v editoru i po volbě jiné poznámky
+        f.rtBox.Text = "nová"
+        f.cbSkupina.Text = "Práce"
+        Answer("Yes")
+        f.cbPoznámka.Text = "Úkol"
+        Assert.AreEqual({"Máte novou neuloženou poznámku. Chcete ji uložit?", "nová", "True"}, {LastSaid, f.rtBox.Text, CStr(f.panSave.Visible)})
     End Sub
 
     <Test>
@@ -179,6 +186,15 @@ Public Class EditorTests
         Assert.AreEqual(velikost + 1, f.rtBox.SelectionFont.Size)
         f.KryptonButton15.PerformClick()
         Assert.AreEqual(velikost, f.rtBox.SelectionFont.Size)
+        '//Druh a řez písma zůstanou; velikost za hranicí pole ani smíšený výběr se nezmění
+        f.rtBox.SelectionFont = New Font(FontFamily.GenericMonospace, 149, FontStyle.Underline)
+        f.KryptonButton14.PerformClick()
+        f.KryptonButton14.PerformClick()
+        Assert.AreEqual({FontFamily.GenericMonospace.Name, "150", "Underline", "150"}, {f.rtBox.SelectionFont.Name, CStr(f.rtBox.SelectionFont.Size), f.rtBox.SelectionFont.Style.ToString(), CStr(f.KryptonNumericUpDown1.Value)})
+        f.rtBox.Select(0, 5)
+        f.KryptonButton15.PerformClick()
+        f.rtBox.Select(0, 3)
+        Assert.AreEqual(150, f.rtBox.SelectionFont.Size)
         f.KryptonNumericUpDown1.Value = 20
         Assert.AreEqual(20, f.rtBox.SelectionFont.Size)
         Answer(Sub(d)
@@ -259,6 +275,14 @@ Public Class EditorTests
         f.KryptonCheckButton8.PerformClick()
         Assert.AreEqual(FontStyle.Italic, f.rtBox.SelectionFont.Style)
         Assert.AreEqual(14, f.rtBox.SelectionFont.Size)
+
+        '//Předvolba bez kurzívy po předvolbě s kurzívou tlačítko kurzívy vypne
+        f.KryptonButton9.PerformClick()
+        f.numStyl.Value = 5
+        f.KryptonCheckButton11.PerformClick()
+        f.KryptonCheckButton8.PerformClick()
+        f.KryptonCheckButton6.PerformClick()
+        Assert.AreEqual({False, FontStyle.Regular}, {f.KryptonButton9.Checked, f.rtBox.SelectionFont.Style})
 
         Raise(f.KryptonLinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(Nothing))
         Assert.AreEqual("Styl formátování pracuje pouze s výchozím druhem písma", LastSaid)

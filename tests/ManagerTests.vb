@@ -49,7 +49,7 @@ Public Class ManagerTests
 
     <Test>
     Public Sub J22_NotesAreMovedRenamedAndDeleted()
-        OpenManager("Domov\Nákup", "Práce\Úkol")
+        OpenManager("Domov\Nákup", "Práce\Úkol", "Abc\Úkol")
         Pick(f.lbManager, "   >  Nákup")
         Pick(f.lbSekce, "Práce")
         f.KryptonButton22.PerformClick()
@@ -64,16 +64,31 @@ Public Class ManagerTests
         f.KryptonButton23.PerformClick()
         Assert.IsTrue(File.Exists(Path.Combine(Notes, "Práce", "Seznam.rtf")))
         Pick(f.lbManager, "   >  Seznam")
+        f.tbNovýNázevPoznámky.Text = "Úkol"
+        f.KryptonButton23.PerformClick()
+        StringAssert.StartsWith("Chyba při přejmenovávání poznámky", LastSaid)
+        Pick(f.lbManager, "   >  Seznam")
         Answer("Yes")
         f.KryptonButton26.PerformClick()
         Assert.AreEqual("Opravdu si přejete smazat poznámku Seznam ze skupiny Práce?", LastSaid)
         Assert.IsFalse(File.Exists(Path.Combine(Notes, "Práce", "Seznam.rtf")))
-        CollectionAssert.AreEquivalent({"Domov", "Práce", "   >  Úkol"}, f.lbManager.Items)
+
+        '//Skupina kratší než 4 znaky je pořád skupina; přesun tam, kde poznámka stejného jména už je
+        Pick(f.lbManager, "Abc")
+        f.KryptonButton23.PerformClick()
+        Assert.AreEqual("Pro přejmenování poznámky nelze vybrat ve stromu poznámek skupinu", LastSaid)
+        f.KryptonButton26.PerformClick()
+        Assert.AreEqual("Pro smazání poznámky nelze vybrat ve stromu poznámek skupinu", LastSaid)
+        f.lbManager.SelectedIndex = f.lbManager.Items.IndexOf("Abc") + 1
+        Pick(f.lbSekce, "Práce")
+        f.KryptonButton22.PerformClick()
+        StringAssert.StartsWith("Chyba při přesouvání poznámky", LastSaid)
+        CollectionAssert.AreEquivalent({"Abc", "   >  Úkol", "Domov", "Práce", "   >  Úkol"}, f.lbManager.Items)
     End Sub
 
     <Test>
     Public Sub J23_JumpListSlotIsFilledAndReleased()
-        OpenManager("Domov\Nákup")
+        OpenManager("Domov\Nákup", "Abc\Plán")
         Dim output As New StringWriter, console0 = Console.Out
         Console.SetOut(output)
         Try
@@ -97,6 +112,9 @@ Public Class ManagerTests
             StringAssert.Contains("3: -", f.lblJumpNáhled.Text)
             lines = JumpListLines(output)
             Assert.AreEqual("Úkoly", lines(lines.IndexOf("Připojené poznámky") + 1))
+            Pick(f.lbJumList, "   >  Plán")
+            f.KryptonButton28.PerformClick()
+            StringAssert.Contains("Item3Name=Abc\Plán.rtf", File.ReadAllText(Ini))
         Finally
             Console.SetOut(console0)
         End Try
@@ -111,7 +129,7 @@ Public Class ManagerTests
 
     <Test>
     Public Sub J24_PreviewWindowShowsTheSelectedNote()
-        OpenManager("Domov\Nákup")
+        OpenManager("Domov\Nákup", "Abc\Plán")
         Pick(f.lbManager, "   >  Nákup")
         f.KryptonButton99.PerformClick()
         Pump()
@@ -121,6 +139,9 @@ Public Class ManagerTests
             Assert.AreEqual("Domov", náhled.cbSkupina.Text)
             Assert.AreEqual("Nákup", náhled.cbPoznámka.Text)
             StringAssert.Contains("text Domov-Nákup", náhled.rtNáhled.Text)
+            Pick(f.lbManager, "   >  Plán")
+            f.KryptonButton99.PerformClick()
+            Assert.AreEqual({"Abc", "Plán"}, {náhled.cbSkupina.Text, náhled.cbPoznámka.Text})
         Finally
             náhled.Close()
         End Try

@@ -63,6 +63,29 @@ Public Class StartTests
             Start(Path.Combine(App, "externí", "Dopis.rtf"))
         End Using
         StringAssert.StartsWith("Poznámku nelze otevřít: ", LastSaid)
+        f.Close()
+
+        '//Argument úlohy "Aktivovat program" editor nic neotevře; jiný text bez cesty soubor není
+        Said.Clear()
+        Start("actme")
+        f.XtraTabControl2.SelectedTabPage = f.TabEditor
+        Assert.AreEqual({"", ""}, {f.rtBox.Text, LastSaid})
+        f.Close()
+        Start("-x")
+        f.XtraTabControl2.SelectedTabPage = f.TabEditor
+        StringAssert.StartsWith("Poznámku nelze otevřít: ", LastSaid)
+        f.Close()
+
+        '//Cesta bez složky nad skupinou, jako u souboru v kořeni disku
+        Dim složka = Environment.CurrentDirectory
+        Environment.CurrentDirectory = App
+        Try
+            Start("externí/Dopis.rtf")
+            f.XtraTabControl2.SelectedTabPage = f.TabEditor
+            Assert.AreEqual({"Editor externího souboru rtf", "venku"}, {f.KryptonLabel40.Text, f.rtBox.Text})
+        Finally
+            Environment.CurrentDirectory = složka
+        End Try
     End Sub
 
     <Test>
