@@ -25,10 +25,10 @@ Partial Public Class Form1
         End Try
 
         'stat
-        Dim newi As Integer = ini.ReadInteger("Stat", "StSum", 0)
-        newi += 1
-        ini.Write("Stat", "StSum", newi)
-        lblStatSumStart.Text = newi
+        Dim početSpuštění As Integer = ini.ReadInteger("Stat", "StSum", 0)
+        početSpuštění += 1
+        ini.Write("Stat", "StSum", početSpuštění)
+        lblStatSumStart.Text = početSpuštění
         lblStatLastStart.Text = ini.ReadString("Stat", "StLast", "-?-")
         ini.Write("Stat", "StLast", DateTime.Now)
 
@@ -82,9 +82,9 @@ Partial Public Class Form1
         Me.Refresh()
 
         Try
-            Dim lastPoz As String = ""
-            Dim new1Poz As String = ""
-            Dim eAt As Boolean = False
+            Dim cestaPoz As String = ""
+            Dim názevPoz As String = ""
+            Dim chybaImportu As Boolean = False
             My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & My.User.Name)
             Dim volnéPoznámky = My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\" & My.User.Name)
             For i = 1 To volnéPoznámky.Count
@@ -92,17 +92,17 @@ Partial Public Class Form1
                 If My.Computer.FileSystem.DirectoryExists(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\" & "Importováno") = False Then
                     My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\" & "Importováno")
                 End If
-                new1Poz = My.Computer.FileSystem.GetFileInfo(volnéPoznámky.Item(i - 1)).Name
-                lastPoz = My.Application.Info.DirectoryPath & "\" & My.User.Name & "\" & new1Poz
+                názevPoz = My.Computer.FileSystem.GetFileInfo(volnéPoznámky.Item(i - 1)).Name
+                cestaPoz = My.Application.Info.DirectoryPath & "\" & My.User.Name & "\" & názevPoz
                 Try
-                    My.Computer.FileSystem.MoveFile(lastPoz, My.Application.Info.DirectoryPath & "\" & My.User.Name & "\Importováno" & "\" & new1Poz, False)
+                    My.Computer.FileSystem.MoveFile(cestaPoz, My.Application.Info.DirectoryPath & "\" & My.User.Name & "\Importováno" & "\" & názevPoz, False)
                 Catch ex As Exception
-                    eAt = True
+                    chybaImportu = True
 
                 End Try
 
             Next
-            If eAt = True Then
+            If chybaImportu = True Then
                 ComponentFactory.Krypton.Toolkit.KryptonMessageBox.Show("Nepodařilo se importovat některé poznámky ze starší verze", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
@@ -277,10 +277,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub timKontrolaAktualizace_Tick(sender As Object, e As EventArgs) Handles timKontrolaAktualizace.Tick
-        If actPokusůZkývá = 0 Then
+        If actPokusůZbývá = 0 Then
             timKontrolaAktualizace.Enabled = False
         Else
-            actPokusůZkývá -= 1
+            actPokusůZbývá -= 1
         End If
         Dim actverze As String
         Try

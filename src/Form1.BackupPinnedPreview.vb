@@ -10,7 +10,7 @@ Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
 
     Private Sub KryptonButton29_Click(sender As System.Object, e As System.EventArgs) Handles KryptonButton29.Click
-        Dim drExe As String
+        Dim složkaZáloh As String
 
         Cursor = Cursors.WaitCursor
         ' The group colour is the backup status: grey while working, blue on success, pink on
@@ -28,16 +28,16 @@ Partial Public Class Form1
 
             End Try
             Dim addF As New Ionic.Zip.ZipFile
-            Dim addFail As String = ""
+            Dim souborZálohy As String = ""
             addF.AddDirectory(My.Application.Info.DirectoryPath & "\" & My.User.Name)
             addF.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
             ' Fields are not zero-padded, so month 3 gives ".3." and not ".03.". The millisecond
             ' keeps two backups made in the same second apart.
-            addFail = "\" & Now.Year & "." & Now.Month & "." & Now.Day & " " & Now.Hour & "-" & Now.Minute & "-" & Now.Second & "-" & Now.Millisecond & ".zip"
-            addFail = My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name & addFail.Replace(":", "-")
+            souborZálohy = "\" & Now.Year & "." & Now.Month & "." & Now.Day & " " & Now.Hour & "-" & Now.Minute & "-" & Now.Second & "-" & Now.Millisecond & ".zip"
+            souborZálohy = My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name & souborZálohy.Replace(":", "-")
             ' The backup folder must exist before Save writes into it.
             My.Computer.FileSystem.CreateDirectory(My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name)
-            addF.Save(addFail)
+            addF.Save(souborZálohy)
             Me.KryptonGroup20.StateCommon.Back.Color1 = Color.FromArgb(191, 210, 234)
             Refresh()
         Catch ex As Exception
@@ -50,9 +50,9 @@ Partial Public Class Form1
         ' The list is rebuilt whether the backup succeeded or not. It holds bare file names, and
         ' the full path is rebuilt when a backup is opened or deleted.
         listZálohy.Items.Clear()
-        drExe = My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name
-        For i = 1 To My.Computer.FileSystem.GetFiles(drExe).Count
-            listZálohy.Items.Add(My.Computer.FileSystem.GetFileInfo((My.Computer.FileSystem.GetFiles(drExe))(i - 1)).Name)
+        složkaZáloh = My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name
+        For i = 1 To My.Computer.FileSystem.GetFiles(složkaZáloh).Count
+            listZálohy.Items.Add(My.Computer.FileSystem.GetFileInfo((My.Computer.FileSystem.GetFiles(složkaZáloh))(i - 1)).Name)
         Next
 
         Cursor = Cursors.Default
@@ -82,7 +82,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonButton30_Click(sender As System.Object, e As System.EventArgs) Handles KryptonButton30.Click
-        Dim drExe As String
+        Dim složkaZáloh As String
 
         ' Deleting a backup is refused until the demo activation code has been entered in this
         ' session.
@@ -106,9 +106,9 @@ Partial Public Class Form1
         End If
 
         listZálohy.Items.Clear()
-        drExe = My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name
-        For i = 1 To My.Computer.FileSystem.GetFiles(drExe).Count
-            listZálohy.Items.Add(My.Computer.FileSystem.GetFileInfo((My.Computer.FileSystem.GetFiles(drExe))(i - 1)).Name)
+        složkaZáloh = My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name
+        For i = 1 To My.Computer.FileSystem.GetFiles(složkaZáloh).Count
+            listZálohy.Items.Add(My.Computer.FileSystem.GetFileInfo((My.Computer.FileSystem.GetFiles(složkaZáloh))(i - 1)).Name)
         Next
     End Sub
 
@@ -117,7 +117,7 @@ Partial Public Class Form1
         ini.DeleteKey("JumpList", "Item" & numJumlList.Value & "Name")
         ini.DeleteKey("JumpList", "Item" & numJumlList.Value & "Sek")
         ini.DeleteKey("JumpList", "Item" & numJumlList.Value & "Poz")
-        zápsiJumplistu()
+        zápisJumplistu()
 
         lblJumpNáhled.Text = "Náhled položek JumListu:"
         ' The preview lists slots 1-7, matching btnJump1-7, and shows "-" for an empty slot.
@@ -265,11 +265,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub KryptonButton35_Click(sender As System.Object, e As System.EventArgs) Handles btnNeukládat.Click
+    Private Sub btnNeukládat_Click(sender As System.Object, e As System.EventArgs) Handles btnNeukládat.Click
         KryptonButton16_Click(Nothing, Nothing)
     End Sub
 
-    Private Sub KryptonButton36_Click(sender As System.Object, e As System.EventArgs) Handles btnUložit.Click
+    Private Sub btnUložit_Click(sender As System.Object, e As System.EventArgs) Handles btnUložit.Click
 
         ' An empty path means the note was never saved, so the save panel is offered instead. The
         ' panel is centred in rtBox and raised by 150 px; for example, rtBox 600x400 with a
@@ -284,12 +284,12 @@ Partial Public Class Form1
         End If
 
         KryptonLabel40.Values.ExtraText = "Již uložené poznámky se ukládají automaticky. Není tedy nutné je ručně ukládat"
-        Dim prom As String
+        Dim cesta As String
         ' The path is kept aside so the reload uses it whatever UložitPoznámku leaves in
         ' otevřenáPoznámka.
-        prom = otevřenáPoznámka
+        cesta = otevřenáPoznámka
         UložitPoznámku()
-        otevřenáPoznámka = prom
+        otevřenáPoznámka = cesta
         rtBox.LoadFile(otevřenáPoznámka)
     End Sub
 
@@ -333,7 +333,7 @@ Partial Public Class Form1
     ''' group is the nearest row above it without that mark, and its name is the row with the first
     ''' 6 characters removed.
     ''' </summary>
-    Private Sub KryptonButton35_Click_1(sender As System.Object, e As System.EventArgs) Handles KryptonButton35.Click, KryptonButton99.Click
+    Private Sub KryptonButton35_Click(sender As System.Object, e As System.EventArgs) Handles KryptonButton35.Click, KryptonButton99.Click
         If lbManager.SelectedIndex = -1 Then
             KryptonMessageBox.Show("Nejprve vyberte poznámku, kterou chcete zobrazit", "" & Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub

@@ -412,9 +412,9 @@ Partial Public Class Form1
 
             ' Holds the user's clipboard so it can be put back after the image has been pasted
             ' through it.
-            Dim t
+            Dim schránka
             Try
-                t = Clipboard.GetDataObject()
+                schránka = Clipboard.GetDataObject()
             Catch ex2 As Exception
             End Try
 
@@ -430,9 +430,9 @@ Partial Public Class Form1
             End Try
 
             Try
-                ' If reading the clipboard failed, t is Nothing, SetDataObject throws, and the
-                ' exception is ignored.
-                Clipboard.SetDataObject(t)
+                ' If reading the clipboard failed, schránka is Nothing, SetDataObject throws, and
+                ' the exception is ignored.
+                Clipboard.SetDataObject(schránka)
             Catch ex As Exception
             End Try
 
@@ -453,9 +453,9 @@ Partial Public Class Form1
         Else
             rtBox.Focus()
 
-            Dim t
+            Dim schránka
             Try
-                t = Clipboard.GetDataObject()
+                schránka = Clipboard.GetDataObject()
             Catch ex2 As Exception
             End Try
 
@@ -470,7 +470,7 @@ Partial Public Class Form1
             End Try
 
             Try
-                Clipboard.SetDataObject(t)
+                Clipboard.SetDataObject(schránka)
             Catch ex As Exception
             End Try
 

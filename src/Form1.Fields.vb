@@ -22,7 +22,7 @@ Partial Public Class Form1
     ''' </summary>
     Dim ini As New workIni.IniReader(My.Application.Info.DirectoryPath & "\set.ini")
     
-    Private actPokusůZkývá As Integer = 7 '*** Nastavení počtu pokusů uživatelského vstupu do chráněné poznámky 
+    Private actPokusůZbývá As Integer = 7 '*** Nastavení počtu pokusů uživatelského vstupu do chráněné poznámky 
     
     Dim pcverze As String = "4.2" '*** verze programu 
     Dim oznaceniprogramu As String = "3742" '*** oznaceni programu

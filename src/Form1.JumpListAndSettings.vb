@@ -66,8 +66,8 @@ Partial Public Class Form1
     End Sub
     Private Sub WriteJumpList()
         ' Vytvořte sadu tras odkazu, které chcete přidat do vlastní kategorie
-        Dim categoryLinkPaths1 As New JumpListCustomCategory("Úkoly")
-        Dim categoryLinkPaths4 As New JumpListCustomCategory("Připojené poznámky")
+        Dim categoryTasks As New JumpListCustomCategory("Úkoly")
+        Dim categoryNotes As New JumpListCustomCategory("Připojené poznámky")
 
 
         If ini.ReadString("JumpList", "Item1Name", "") <> "" And My.Computer.FileSystem.FileExists(ini.ReadString("JumpList", "Item1Path", "")) = True Then
@@ -78,7 +78,7 @@ Partial Public Class Form1
                 shellLink.IconReference = New IconReference(apppath & "\jl001.ico", 0)
             Catch ex As Exception
             End Try
-            categoryLinkPaths4.AddJumpListItems(shellLink)
+            categoryNotes.AddJumpListItems(shellLink)
         End If
 
         If ini.ReadString("JumpList", "Item2Name", "") <> "" And My.Computer.FileSystem.FileExists(ini.ReadString("JumpList", "Item2Path", "")) = True Then
@@ -89,7 +89,7 @@ Partial Public Class Form1
                 shellLink.IconReference = New IconReference(apppath & "\jl001.ico", 0)
             Catch ex As Exception
             End Try
-            categoryLinkPaths4.AddJumpListItems(shellLink)
+            categoryNotes.AddJumpListItems(shellLink)
         End If
 
         If ini.ReadString("JumpList", "Item3Name", "") <> "" And My.Computer.FileSystem.FileExists(ini.ReadString("JumpList", "Item3Path", "")) = True Then
@@ -100,7 +100,7 @@ Partial Public Class Form1
                 shellLink.IconReference = New IconReference(apppath & "\jl001.ico", 0)
             Catch ex As Exception
             End Try
-            categoryLinkPaths4.AddJumpListItems(shellLink)
+            categoryNotes.AddJumpListItems(shellLink)
         End If
 
         If ini.ReadString("JumpList", "Item4Name", "") <> "" And My.Computer.FileSystem.FileExists(ini.ReadString("JumpList", "Item4Path", "")) = True Then
@@ -111,7 +111,7 @@ Partial Public Class Form1
                 shellLink.IconReference = New IconReference(apppath & "\jl001.ico", 0)
             Catch ex As Exception
             End Try
-            categoryLinkPaths4.AddJumpListItems(shellLink)
+            categoryNotes.AddJumpListItems(shellLink)
         End If
 
         If ini.ReadString("JumpList", "Item5Name", "") <> "" And My.Computer.FileSystem.FileExists(ini.ReadString("JumpList", "Item5Path", "")) = True Then
@@ -122,7 +122,7 @@ Partial Public Class Form1
                 shellLink.IconReference = New IconReference(apppath & "\jl001.ico", 0)
             Catch ex As Exception
             End Try
-            categoryLinkPaths4.AddJumpListItems(shellLink)
+            categoryNotes.AddJumpListItems(shellLink)
         End If
 
         If ini.ReadString("JumpList", "Item6Name", "") <> "" And My.Computer.FileSystem.FileExists(ini.ReadString("JumpList", "Item6Path", "")) = True Then
@@ -133,7 +133,7 @@ Partial Public Class Form1
                 shellLink.IconReference = New IconReference(apppath & "\jl001.ico", 0)
             Catch ex As Exception
             End Try
-            categoryLinkPaths4.AddJumpListItems(shellLink)
+            categoryNotes.AddJumpListItems(shellLink)
         End If
 
         If ini.ReadString("JumpList", "Item7Name", "") <> "" And My.Computer.FileSystem.FileExists(ini.ReadString("JumpList", "Item7Path", "")) = True Then
@@ -144,22 +144,22 @@ Partial Public Class Form1
             Catch ex As Exception
             End Try
             shellLink.Arguments = """" & ini.ReadString("JumpList", "Item7Path", "") & """"
-            categoryLinkPaths4.AddJumpListItems(shellLink)
+            categoryNotes.AddJumpListItems(shellLink)
         End If
 
 
         Dim shellLink1 As New JumpListLink(System.Reflection.Assembly.GetExecutingAssembly().Location, Me.Text)
         shellLink1.Title = "Aktivovat program"
         shellLink1.Arguments = "actme"
-        categoryLinkPaths1.AddJumpListItems(shellLink1)
+        categoryTasks.AddJumpListItems(shellLink1)
 
-        MYjumplist.AddCustomCategories(categoryLinkPaths4)
-        MYjumplist.AddCustomCategories(categoryLinkPaths1)
+        MYjumplist.AddCustomCategories(categoryNotes)
+        MYjumplist.AddCustomCategories(categoryTasks)
         MYjumplist.Refresh()
 
     End Sub
 
-    Public Sub zápsiJumplistu()
+    Public Sub zápisJumplistu()
         'Write JumpList
         Try
             MYjumplist = JumpList.CreateJumpList()
@@ -172,7 +172,7 @@ Partial Public Class Form1
 
     Private Sub timZápisJumplistu_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timZápisJumplistu.Tick
         timZápisJumplistu.Enabled = False
-        zápsiJumplistu()
+        zápisJumplistu()
     End Sub
 
     Private Sub KryptonNumericUpDown1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -276,7 +276,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub KryptonButton2_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
+    Private Sub KryptonButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton2.Click
         Try
             Process.Start("mailto:" & "info@notes.example")
         Catch ex As System.Exception

@@ -33,16 +33,16 @@ Partial Public Class Form1
             If CommandInputArg <> "" = True Then
 
                 Dim cesta As String
-                Dim cesta2 As String
-                Dim cesta3 As String
+                Dim poznámka As String
+                Dim skupina As String
                 cesta = CommandInputArg
                 '//Odebrání .rtf
                 If cesta.Length >= 4 Then cesta = cesta.Remove(cesta.Length - 4, 4)
                 '//Zjištění, ve které složce soubor je
                 For i = 0 To cesta.Length - 1
                     If cesta(cesta.Length - 1 - i) = "\" Then
-                        cesta2 = cesta.Substring(cesta.Length - i, i)
-                        cesta = cesta.Remove(cesta.Length - i - 1, cesta2.Length + 1)
+                        poznámka = cesta.Substring(cesta.Length - i, i)
+                        cesta = cesta.Remove(cesta.Length - i - 1, poznámka.Length + 1)
                         Exit For
                     End If
                 Next
@@ -50,12 +50,12 @@ Partial Public Class Form1
                 ' which is used as the group for the note. A path without a folder leaves no group.
                 For i = 0 To cesta.Length - 1
                     If cesta(cesta.Length - 1 - i) = "\" Then
-                        cesta3 = cesta.Substring(cesta.Length - i, i)
+                        skupina = cesta.Substring(cesta.Length - i, i)
                         Exit For
                     End If
                 Next
-                cbSkupina.Text = cesta3
-                cbPoznámka.Text = cesta2
+                cbSkupina.Text = skupina
+                cbPoznámka.Text = poznámka
 
                 ' The file is loaded here as an external rtf only when the note combobox text ends
                 ' up empty after the two assignments above.
@@ -226,15 +226,15 @@ Partial Public Class Form1
         ' Any failure while counting leaves both statistics labels unchanged.
         Try
             '//Funkce na zjištění statistik
-            Dim fc As String
-            Dim F As Integer = 0
+            Dim skupina As String
+            Dim početPoznámek As Integer = 0
             Dim i As Integer
             '//Načte všechny SKUPINY
             For i = 1 To My.Computer.FileSystem.GetDirectories(My.Application.Info.DirectoryPath & "\" & My.User.Name).Count
-                fc = My.Computer.FileSystem.GetDirectoryInfo(My.Computer.FileSystem.GetDirectories(My.Application.Info.DirectoryPath & "\" & My.User.Name).Item(i - 1)).Name
-                F += My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\" & fc).Count
+                skupina = My.Computer.FileSystem.GetDirectoryInfo(My.Computer.FileSystem.GetDirectories(My.Application.Info.DirectoryPath & "\" & My.User.Name).Item(i - 1)).Name
+                početPoznámek += My.Computer.FileSystem.GetFiles(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\" & skupina).Count
             Next
-            lblStatPozn.Text = F
+            lblStatPozn.Text = početPoznámek
             ' When the For loop ends, i is one past its upper bound, so i - 1 is the group count.
             ' With 3 groups i ends at 4. With no groups i stays 1 and the count is 0.
             lblStatSkupin.Text = i - 1

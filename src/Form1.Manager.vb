@@ -368,7 +368,7 @@ Partial Public Class Form1
             ini.Write("JumpList", "Item" & numJumlList.Value & "Sek", Skupina)
             ini.Write("JumpList", "Item" & numJumlList.Value & "Poz", Poznámka)
             'zápis do JumpListu
-            zápsiJumplistu()
+            zápisJumplistu()
 
         Else
             ComponentFactory.Krypton.Toolkit.KryptonMessageBox.Show("Nejprve vyberte poznámku", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)

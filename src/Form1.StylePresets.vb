@@ -82,7 +82,7 @@ Partial Public Class Form1
         ' The extended font button is unchecked and its handler is run after every preset,
         ' whatever the section contains.
         chbPísmoExtended.Checked = False
-        KryptonCheckButton2_Click_1(Nothing, Nothing)
+        chbPísmoExtended_Click(Nothing, Nothing)
 
     End Sub
 
@@ -132,7 +132,7 @@ Partial Public Class Form1
         End If
 
         chbPísmoExtended.Checked = False
-        KryptonCheckButton2_Click_1(Nothing, Nothing)
+        chbPísmoExtended_Click(Nothing, Nothing)
 
     End Sub
 
@@ -182,7 +182,7 @@ Partial Public Class Form1
         End If
 
         chbPísmoExtended.Checked = False
-        KryptonCheckButton2_Click_1(Nothing, Nothing)
+        chbPísmoExtended_Click(Nothing, Nothing)
 
     End Sub
 
@@ -232,7 +232,7 @@ Partial Public Class Form1
         End If
 
         chbPísmoExtended.Checked = False
-        KryptonCheckButton2_Click_1(Nothing, Nothing)
+        chbPísmoExtended_Click(Nothing, Nothing)
 
     End Sub
 
@@ -282,7 +282,7 @@ Partial Public Class Form1
         End If
 
         chbPísmoExtended.Checked = False
-        KryptonCheckButton2_Click_1(Nothing, Nothing)
+        chbPísmoExtended_Click(Nothing, Nothing)
 
     End Sub
 
@@ -332,7 +332,7 @@ Partial Public Class Form1
         End If
 
         chbPísmoExtended.Checked = False
-        KryptonCheckButton2_Click_1(Nothing, Nothing)
+        chbPísmoExtended_Click(Nothing, Nothing)
 
     End Sub
 
@@ -382,7 +382,7 @@ Partial Public Class Form1
         End If
 
         chbPísmoExtended.Checked = False
-        KryptonCheckButton2_Click_1(Nothing, Nothing)
+        chbPísmoExtended_Click(Nothing, Nothing)
 
     End Sub
 
@@ -432,7 +432,7 @@ Partial Public Class Form1
         End If
 
         chbPísmoExtended.Checked = False
-        KryptonCheckButton2_Click_1(Nothing, Nothing)
+        chbPísmoExtended_Click(Nothing, Nothing)
 
     End Sub
 

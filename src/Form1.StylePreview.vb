@@ -9,7 +9,7 @@ Partial Public Class Form1
     ''' the steps are drawn one by one. The final height is 243 expanded or 81 collapsed either way,
     ''' and the width stays 295.
     ''' </summary>
-    Private Sub KryptonCheckButton2_Click_1(sender As Object, e As EventArgs) Handles chbPísmoExtended.Click
+    Private Sub chbPísmoExtended_Click(sender As Object, e As EventArgs) Handles chbPísmoExtended.Click
         If chbPísmoExtended.Checked Then
             If chbEfects.Checked Then
                 panPísmo.Size = New Size(295, 189)
@@ -91,7 +91,7 @@ Partial Public Class Form1
         ' Collapses the panel after applying, through the same sizing routine the toggle button
         ' uses.
         chbPísmoExtended.Checked = False
-        KryptonCheckButton2_Click_1(Nothing, Nothing)
+        chbPísmoExtended_Click(Nothing, Nothing)
     End Sub
     ''' <summary>
     ''' Hover preview for Style01. The nine preview handlers are identical apart from the section
