@@ -116,7 +116,7 @@ Partial Public Class Form1
             UložitPoznámku()
         ElseIf XtraTabControl2.SelectedTabPageIndex = 1 And neuloženéZměny = True And rtBox.Text.Length > 0 Then
             If (ComponentFactory.Krypton.Toolkit.KryptonMessageBox.Show("Máte novou neuloženou poznámku. Chcete ji uložit?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes) Then
-                panSave.Location = New Point(((rtBox.Width - panSave.Width) / 2), ((rtBox.Height - panSave.Height) - 150) / 2)
+                panSave.Location = New Point((rtBox.Width - panSave.Width) / 2, (rtBox.Height - panSave.Height - 150) / 2)
                 panSave.Visible = True
                 cbPoznámka.Enabled = False
                 XtraTabControl2.SelectedTabPage = TabEditor
@@ -311,8 +311,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnStáhnouNovouVerzi_Click(sender As Object, e As EventArgs) Handles btnStáhnouNovouVerzi.Click
-        Dim wb = nwebbrowser
-        wb.Url = New Uri("http://notes-app.example/download/gmym.exe")
+        nwebbrowser.Url = New Uri("http://notes-app.example/download/gmym.exe")
     End Sub
 
     Private Sub timNeaktivováno_Tick(sender As Object, e As EventArgs) Handles timNeaktivováno.Tick

@@ -41,7 +41,7 @@ Partial Public Class Form1
             Me.KryptonGroup20.StateCommon.Back.Color1 = Color.FromArgb(191, 210, 234)
             Refresh()
         Catch ex As Exception
-            KryptonMessageBox.Show("Vyskytla se chyba při vytváření záložního souboru: " & ex.Message, "" & Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            KryptonMessageBox.Show("Vyskytla se chyba při vytváření záložního souboru: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.KryptonGroup20.StateCommon.Back.Color1 = Color.FromArgb(255, 128, 255)
             Refresh()
         End Try
@@ -52,7 +52,7 @@ Partial Public Class Form1
         listZálohy.Items.Clear()
         složkaZáloh = My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name
         For i = 1 To My.Computer.FileSystem.GetFiles(složkaZáloh).Count
-            listZálohy.Items.Add(My.Computer.FileSystem.GetFileInfo((My.Computer.FileSystem.GetFiles(složkaZáloh))(i - 1)).Name)
+            listZálohy.Items.Add(My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(složkaZáloh)(i - 1)).Name)
         Next
 
         Cursor = Cursors.Default
@@ -65,10 +65,10 @@ Partial Public Class Form1
             Try
                 Process.Start(My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name & "\" & listZálohy.SelectedItem)
             Catch ex As Exception
-                KryptonMessageBox.Show("Vyskytla se chyba při otevírání zvolené zálohy:" & ex.Message, "" & Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                KryptonMessageBox.Show("Vyskytla se chyba při otevírání zvolené zálohy:" & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
-            KryptonMessageBox.Show("Nejprve vyberte zálohu, kterou chcete otevřít", "" & Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            KryptonMessageBox.Show("Nejprve vyberte zálohu, kterou chcete otevřít", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         End If
     End Sub
 
@@ -77,7 +77,7 @@ Partial Public Class Form1
             Process.Start(My.Application.Info.DirectoryPath & "\" & My.User.Name)
 
         Catch ex As Exception
-            KryptonMessageBox.Show("Vyskytla se chyba při otevírání skupin poznámek:" & ex.Message, "" & Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            KryptonMessageBox.Show("Vyskytla se chyba při otevírání skupin poznámek:" & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -87,19 +87,19 @@ Partial Public Class Form1
         ' Deleting a backup is refused until the demo activation code has been entered in this
         ' session.
         If aktivováno = False Then
-            KryptonMessageBox.Show("Tato akce vyžaduje aktivaci", "" & Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            KryptonMessageBox.Show("Tato akce vyžaduje aktivaci", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
         If listZálohy.SelectedItem <> "" Then
             Try
-                If KryptonMessageBox.Show("Opravdu si přejete smazat zvolenou zálohu?", "" & Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+                If KryptonMessageBox.Show("Opravdu si přejete smazat zvolenou zálohu?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                     My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name & "\" & listZálohy.SelectedItem)
                 End If
             Catch ex As Exception
-                KryptonMessageBox.Show("Chyba při mazání zálohy: " & ex.Message, "" & Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                KryptonMessageBox.Show("Chyba při mazání zálohy: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
-            KryptonMessageBox.Show("Nejprve vyberte zálohu, kterou chcete smazat", "" & Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            KryptonMessageBox.Show("Nejprve vyberte zálohu, kterou chcete smazat", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             ' Leaving here skips the list refresh below. Answering No in the question above still
             ' refreshes it.
             Exit Sub
@@ -108,7 +108,7 @@ Partial Public Class Form1
         listZálohy.Items.Clear()
         složkaZáloh = My.Application.Info.DirectoryPath & "\Backup\" & My.User.Name
         For i = 1 To My.Computer.FileSystem.GetFiles(složkaZáloh).Count
-            listZálohy.Items.Add(My.Computer.FileSystem.GetFileInfo((My.Computer.FileSystem.GetFiles(složkaZáloh))(i - 1)).Name)
+            listZálohy.Items.Add(My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(složkaZáloh)(i - 1)).Name)
         Next
     End Sub
 
@@ -303,7 +303,7 @@ Partial Public Class Form1
 
     Private Sub KryptonCheckButton2_Click(sender As System.Object, e As System.EventArgs)
         If aktivováno = False Then
-            KryptonMessageBox.Show("Tato akce vyžaduje aktivaci", "" & Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            KryptonMessageBox.Show("Tato akce vyžaduje aktivaci", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
         Try
@@ -335,7 +335,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub KryptonButton35_Click(sender As System.Object, e As System.EventArgs) Handles KryptonButton35.Click, KryptonButton99.Click
         If lbManager.SelectedIndex = -1 Then
-            KryptonMessageBox.Show("Nejprve vyberte poznámku, kterou chcete zobrazit", "" & Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            KryptonMessageBox.Show("Nejprve vyberte poznámku, kterou chcete zobrazit", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
 
@@ -350,7 +350,7 @@ Partial Public Class Form1
             řádek = ""
         End Try
         If řádek <> " >" Then
-            KryptonMessageBox.Show("Pro náhled poznámky nelze vybrat ve stromu poznámek skupinu", "" & Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            KryptonMessageBox.Show("Pro náhled poznámky nelze vybrat ve stromu poznámek skupinu", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         End If
 

@@ -19,10 +19,10 @@ Partial Public Class Form1
         ' Both names become path segments, so the characters Windows forbids in file names are
         ' rejected. An empty name never enters the loop; the length checks below reject it.
         For i = 0 To txSkup.Text.Length - 1
-            If txSkup.Text = "" Or txSkup.Text(i) = "/" Or txSkup.Text(i) = "\" Or txSkup.Text(i) = ":" Or txSkup.Text(i) = "?" Or txSkup.Text(i) = Chr(34) Or txSkup.Text(i) = ">" Or txSkup.Text(i) = "<" Or txSkup.Text(i) = "|" Or txSkup.Text(i) = "*" Then povolitUlozeni = False
+            If txSkup.Text = "" Or txSkup.Text(i) = "/" Or txSkup.Text(i) = "\" Or txSkup.Text(i) = ":" Or txSkup.Text(i) = "?" Or txSkup.Text(i) = ControlChars.Quote Or txSkup.Text(i) = ">" Or txSkup.Text(i) = "<" Or txSkup.Text(i) = "|" Or txSkup.Text(i) = "*" Then povolitUlozeni = False
         Next
         For i = 0 To txPozn.Text.Length - 1
-            If txPozn.Text = "" Or txPozn.Text(i) = "/" Or txPozn.Text(i) = "\" Or txPozn.Text(i) = ":" Or txPozn.Text(i) = "?" Or txPozn.Text(i) = Chr(34) Or txPozn.Text(i) = ">" Or txPozn.Text(i) = "<" Or txPozn.Text(i) = "|" Or txPozn.Text(i) = "*" Then povolitUlozeni = False
+            If txPozn.Text = "" Or txPozn.Text(i) = "/" Or txPozn.Text(i) = "\" Or txPozn.Text(i) = ":" Or txPozn.Text(i) = "?" Or txPozn.Text(i) = ControlChars.Quote Or txPozn.Text(i) = ">" Or txPozn.Text(i) = "<" Or txPozn.Text(i) = "|" Or txPozn.Text(i) = "*" Then povolitUlozeni = False
         Next
 
         If txSkup.Text.Length < 4 Then povolitUlozeni = False
@@ -227,8 +227,8 @@ Partial Public Class Form1
             ' outside the up-down range throws before the text changes, and the text stays as it is.
             ' zobrazeníVelikosti keeps ValueChanged from applying the control's font family.
             zobrazeníVelikosti = True
-            KryptonNumericUpDown1.Value = (rtBox.SelectionFont.Size) + 1
-            rtBox.SelectionFont = New Font(rtBox.SelectionFont.FontFamily, (rtBox.SelectionFont.Size) + 1, rtBox.SelectionFont.Style)
+            KryptonNumericUpDown1.Value = rtBox.SelectionFont.Size + 1
+            rtBox.SelectionFont = New Font(rtBox.SelectionFont.FontFamily, rtBox.SelectionFont.Size + 1, rtBox.SelectionFont.Style)
         Catch ex As Exception
         End Try
         zobrazeníVelikosti = False
@@ -238,8 +238,8 @@ Partial Public Class Form1
     Private Sub KryptonButton15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton15.Click
         Try
             zobrazeníVelikosti = True
-            KryptonNumericUpDown1.Value = (rtBox.SelectionFont.Size) - 1
-            rtBox.SelectionFont = New Font(rtBox.SelectionFont.FontFamily, (rtBox.SelectionFont.Size) - 1, rtBox.SelectionFont.Style)
+            KryptonNumericUpDown1.Value = rtBox.SelectionFont.Size - 1
+            rtBox.SelectionFont = New Font(rtBox.SelectionFont.FontFamily, rtBox.SelectionFont.Size - 1, rtBox.SelectionFont.Style)
         Catch ex As Exception
         End Try
         zobrazeníVelikosti = False

@@ -308,7 +308,7 @@ Partial Public Class Form1
         Dim i As Integer
 
         For i = 1 To celkem
-            Dim vysledek As String = ((My.Computer.FileSystem.GetFileInfo((My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbSkupina.Text)(i - 1))).Name))
+            Dim vysledek As String = My.Computer.FileSystem.GetFileInfo(My.Computer.FileSystem.GetFiles(apppath & "\" & My.User.Name & "\" & cbSkupina.Text)(i - 1)).Name
             cbPoznámka.Items.Add(vysledek.Remove(vysledek.Length - 4, 4))
         Next
         txSkup.Text = cbSkupina.SelectedItem

@@ -5,8 +5,7 @@ Partial Public Class Form1
         ' The standard strip only triggers the menu. It is closed, and the Krypton menu is shown
         ' instead at a zero-size rectangle at the mouse pointer.
         ContextMenuStrip1.Close()
-        Dim kd As New Rectangle(MousePosition.X, MousePosition.Y, 0, 0)
-        cmRightClick.Show(kd)
+        cmRightClick.Show(New Rectangle(MousePosition.X, MousePosition.Y, 0, 0))
     End Sub
     ' pro práci s poznámkami je nutná AKTIVACE
 
@@ -84,7 +83,7 @@ Partial Public Class Form1
             ' nová cesta: apppath & "\" & user & "\" & lbSekce.Items(lbSekce.SelectedIndex) & "\" & Poznámka & ".rtf"
             ' původní cesta: apppath & "\" & user & "\" & Skupina & "\" & Poznámka & ".rtf"
             Try
-                My.Computer.FileSystem.MoveFile((apppath & "\" & My.User.Name & "\" & Skupina & "\" & Poznámka & ".rtf"), (apppath & "\" & My.User.Name & "\" & lbSekce.Items(lbSekce.SelectedIndex) & "\" & Poznámka & ".rtf"))
+                My.Computer.FileSystem.MoveFile(apppath & "\" & My.User.Name & "\" & Skupina & "\" & Poznámka & ".rtf", apppath & "\" & My.User.Name & "\" & lbSekce.Items(lbSekce.SelectedIndex) & "\" & Poznámka & ".rtf")
             Catch ex As Exception
                 ComponentFactory.Krypton.Toolkit.KryptonMessageBox.Show("Chyba při přesouvání poznámky: " & ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -165,7 +164,7 @@ Partial Public Class Form1
 
             ' MOD PŘEJMENOVÁNÍ
             Try
-                My.Computer.FileSystem.RenameFile((apppath & "\" & My.User.Name & "\" & Skupina & "\" & Poznámka & ".rtf"), tbNovýNázevPoznámky.Text & ".rtf")
+                My.Computer.FileSystem.RenameFile(apppath & "\" & My.User.Name & "\" & Skupina & "\" & Poznámka & ".rtf", tbNovýNázevPoznámky.Text & ".rtf")
                 ' smazání pole
                 tbNovýNázevPoznámky.Text = ""
             Catch ex As Exception
@@ -208,7 +207,7 @@ Partial Public Class Form1
             ElseIf ComponentFactory.Krypton.Toolkit.KryptonMessageBox.Show("Opravdu si přejete smazat skupinu " & lbSekce.Items(lbSekce.SelectedIndex) & " včetně obsažených poznámek?", Me.Text, System.Windows.Forms.MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                 ' DeleteAllContents removes the group folder together with every note in it. The
                 ' Yes answer above is the only step before it.
-                My.Computer.FileSystem.DeleteDirectory((apppath & "\" & My.User.Name & "\" & lbSekce.Items(lbSekce.SelectedIndex)), FileIO.DeleteDirectoryOption.DeleteAllContents)
+                My.Computer.FileSystem.DeleteDirectory(apppath & "\" & My.User.Name & "\" & lbSekce.Items(lbSekce.SelectedIndex), FileIO.DeleteDirectoryOption.DeleteAllContents)
             End If
 
 
@@ -270,7 +269,7 @@ Partial Public Class Form1
         '-------------------------------------
         ' MOD SMAZÁNÍ
         If ComponentFactory.Krypton.Toolkit.KryptonMessageBox.Show("Opravdu si přejete smazat poznámku " & Poznámka & " ze skupiny " & Skupina & "?", Me.Text, System.Windows.Forms.MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
-            My.Computer.FileSystem.DeleteFile((apppath & "\" & My.User.Name & "\" & Skupina & "\" & Poznámka & ".rtf"))
+            My.Computer.FileSystem.DeleteFile(apppath & "\" & My.User.Name & "\" & Skupina & "\" & Poznámka & ".rtf")
         End If
         'obnova seznamu
         XtraTabControl2_SelectedPageChanged(Nothing, Nothing)
@@ -297,7 +296,7 @@ Partial Public Class Form1
             Else
                 ' RenameDirectory takes the new name alone, so the folder stays under the user
                 ' folder.
-                My.Computer.FileSystem.RenameDirectory((apppath & "\" & My.User.Name & "\" & lbSekce.Items(lbSekce.SelectedIndex)), tbPřejmenováníSekce.Text)
+                My.Computer.FileSystem.RenameDirectory(apppath & "\" & My.User.Name & "\" & lbSekce.Items(lbSekce.SelectedIndex), tbPřejmenováníSekce.Text)
                 tbPřejmenováníSekce.Text = ""
             End If
         Catch ex As Exception
@@ -378,7 +377,7 @@ Partial Public Class Form1
         ' list at that slot.
         For i = 1 To 7
             Try
-                lblJumpNáhled.Text = lblJumpNáhled.Text & Chr(13) & Chr(10) & CType(i, String) & ": " & ini.ReadString("JumpList", "Item" & CType(i, String) & "Name", "-")
+                lblJumpNáhled.Text = lblJumpNáhled.Text & vbNewLine & i & ": " & ini.ReadString("JumpList", "Item" & i & "Name", "-")
             Catch ex As Exception
                 Exit For
             End Try

@@ -20,13 +20,11 @@ Partial Public Class Form1
     Private Sub KryptonCheckButton5_Click(sender As System.Object, e As System.EventArgs) Handles KryptonCheckButton5.Click
 
         Const čKateg As String = "Style02"
-        Dim c As New Color
 
         ' The stored string is converted to Integer before FromArgb, so any text that is not a
         ' number throws InvalidCastException. With the default "-1", every bit is set, which gives
         ' alpha, red, green and blue of 255: opaque white.
-        c = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
-        KryptonColorButton1.SelectedColor = c
+        KryptonColorButton1.SelectedColor = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
         ' Raised every time a preset sets the colour, including when the colour is unchanged.
         změnabarvy = True
         ' Handlers in this file are called directly with Nothing for sender and e, so none of them
@@ -89,10 +87,8 @@ Partial Public Class Form1
     Private Sub KryptonCheckButton8_Click(sender As System.Object, e As System.EventArgs) Handles KryptonCheckButton8.Click
 
         Const čKateg As String = "Style03"
-        Dim c As New Color
 
-        c = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
-        KryptonColorButton1.SelectedColor = c
+        KryptonColorButton1.SelectedColor = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
         změnabarvy = True
         KryptonColorButton1_SelectedColorChanged(Nothing, Nothing)
 
@@ -139,10 +135,8 @@ Partial Public Class Form1
     Private Sub KryptonCheckButton3_Click(sender As System.Object, e As System.EventArgs) Handles KryptonCheckButton3.Click
 
         Const čKateg As String = "Style04"
-        Dim c As New Color
 
-        c = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
-        KryptonColorButton1.SelectedColor = c
+        KryptonColorButton1.SelectedColor = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
         změnabarvy = True
         KryptonColorButton1_SelectedColorChanged(Nothing, Nothing)
 
@@ -189,10 +183,8 @@ Partial Public Class Form1
     Private Sub KryptonCheckButton6_Click(sender As System.Object, e As System.EventArgs) Handles KryptonCheckButton6.Click
 
         Const čKateg As String = "Style05"
-        Dim c As New Color
 
-        c = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
-        KryptonColorButton1.SelectedColor = c
+        KryptonColorButton1.SelectedColor = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
         změnabarvy = True
         KryptonColorButton1_SelectedColorChanged(Nothing, Nothing)
 
@@ -239,10 +231,8 @@ Partial Public Class Form1
     Private Sub KryptonCheckButton9_Click(sender As System.Object, e As System.EventArgs) Handles KryptonCheckButton9.Click
 
         Const čKateg As String = "Style06"
-        Dim c As New Color
 
-        c = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
-        KryptonColorButton1.SelectedColor = c
+        KryptonColorButton1.SelectedColor = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
         změnabarvy = True
         KryptonColorButton1_SelectedColorChanged(Nothing, Nothing)
 
@@ -289,10 +279,8 @@ Partial Public Class Form1
     Private Sub KryptonCheckButton4_Click(sender As System.Object, e As System.EventArgs) Handles KryptonCheckButton4.Click
 
         Const čKateg As String = "Style07"
-        Dim c As New Color
 
-        c = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
-        KryptonColorButton1.SelectedColor = c
+        KryptonColorButton1.SelectedColor = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
         změnabarvy = True
         KryptonColorButton1_SelectedColorChanged(Nothing, Nothing)
 
@@ -339,10 +327,8 @@ Partial Public Class Form1
     Private Sub KryptonCheckButton7_Click(sender As System.Object, e As System.EventArgs) Handles KryptonCheckButton7.Click
 
         Const čKateg As String = "Style08"
-        Dim c As New Color
 
-        c = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
-        KryptonColorButton1.SelectedColor = c
+        KryptonColorButton1.SelectedColor = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
         změnabarvy = True
         KryptonColorButton1_SelectedColorChanged(Nothing, Nothing)
 
@@ -389,10 +375,8 @@ Partial Public Class Form1
     Private Sub KryptonCheckButton10_Click(sender As System.Object, e As System.EventArgs) Handles KryptonCheckButton10.Click
 
         Const čKateg As String = "Style09"
-        Dim c As New Color
 
-        c = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
-        KryptonColorButton1.SelectedColor = c
+        KryptonColorButton1.SelectedColor = Color.FromArgb(ini.ReadString(čKateg, "Color", "-1"))
         změnabarvy = True
         KryptonColorButton1_SelectedColorChanged(Nothing, Nothing)
 

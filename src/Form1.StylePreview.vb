@@ -43,8 +43,7 @@ Partial Public Class Form1
         Dim styl As String = "Style01"
         ' A missing Color key falls back to "-1", which is 0xFFFFFFFF, opaque white. CInt throws
         ' on non-numeric text, and this handler has no Try around it.
-        Dim bars As Color = Color.FromArgb(CInt(ini.ReadString(styl, "Color", "-1")))
-        KryptonColorButton1.SelectedColor = bars
+        KryptonColorButton1.SelectedColor = Color.FromArgb(CInt(ini.ReadString(styl, "Color", "-1")))
         ' The flag is raised before the colour handler is invoked directly, so that handler sees
         ' it during this call. These handlers are called with Nothing for sender and e, so they
         ' must not rely on either.
@@ -128,8 +127,7 @@ Partial Public Class Form1
         ' built, the new colour shows with the old font. A Size of 0 or less is one such case,
         ' since Font rejects it. The label text also stays that of the previous preview.
         Try
-            Dim bars As Color = Color.FromArgb(CInt(ini.ReadString("Style01", "Color", "-1")))
-            lblNáhledStylu.StateCommon.ShortText.Color1 = bars
+            lblNáhledStylu.StateCommon.ShortText.Color1 = Color.FromArgb(CInt(ini.ReadString("Style01", "Color", "-1")))
             ' Only the family is taken from the label's own Font. Size and style come from the
             ' preset, with size defaulting to 9.
             lblNáhledStylu.StateCommon.ShortText.Font = New Font(oldFnt.FontFamily, ini.ReadInteger("Style01", "Size", 9), newStyl)
@@ -182,8 +180,7 @@ Partial Public Class Form1
             lblNáhledStylu.StateCommon.ShortText.TextH = PaletteRelativeAlign.Center
         End If
         Try
-            Dim bars As Color = Color.FromArgb(CInt(ini.ReadString("Style02", "Color", "-1")))
-            lblNáhledStylu.StateCommon.ShortText.Color1 = bars
+            lblNáhledStylu.StateCommon.ShortText.Color1 = Color.FromArgb(CInt(ini.ReadString("Style02", "Color", "-1")))
             lblNáhledStylu.StateCommon.ShortText.Font = New Font(oldFnt.FontFamily, ini.ReadInteger("Style02", "Size", 9), newStyl)
             lblNáhledStylu.Text = "AaBb2"
         Catch ex As Exception
@@ -214,8 +211,7 @@ Partial Public Class Form1
             lblNáhledStylu.StateCommon.ShortText.TextH = PaletteRelativeAlign.Center
         End If
         Try
-            Dim bars As Color = Color.FromArgb(CInt(ini.ReadString("Style03", "Color", "-1")))
-            lblNáhledStylu.StateCommon.ShortText.Color1 = bars
+            lblNáhledStylu.StateCommon.ShortText.Color1 = Color.FromArgb(CInt(ini.ReadString("Style03", "Color", "-1")))
             lblNáhledStylu.StateCommon.ShortText.Font = New Font(oldFnt.FontFamily, ini.ReadInteger("Style03", "Size", 9), newStyl)
             lblNáhledStylu.Text = "AaBb3"
         Catch ex As Exception
@@ -246,8 +242,7 @@ Partial Public Class Form1
             lblNáhledStylu.StateCommon.ShortText.TextH = PaletteRelativeAlign.Center
         End If
         Try
-            Dim bars As Color = Color.FromArgb(CInt(ini.ReadString("Style04", "Color", "-1")))
-            lblNáhledStylu.StateCommon.ShortText.Color1 = bars
+            lblNáhledStylu.StateCommon.ShortText.Color1 = Color.FromArgb(CInt(ini.ReadString("Style04", "Color", "-1")))
             lblNáhledStylu.StateCommon.ShortText.Font = New Font(oldFnt.FontFamily, ini.ReadInteger("Style04", "Size", 9), newStyl)
             lblNáhledStylu.Text = "AaBb4"
         Catch ex As Exception
@@ -278,8 +273,7 @@ Partial Public Class Form1
             lblNáhledStylu.StateCommon.ShortText.TextH = PaletteRelativeAlign.Center
         End If
         Try
-            Dim bars As Color = Color.FromArgb(CInt(ini.ReadString("Style05", "Color", "-1")))
-            lblNáhledStylu.StateCommon.ShortText.Color1 = bars
+            lblNáhledStylu.StateCommon.ShortText.Color1 = Color.FromArgb(CInt(ini.ReadString("Style05", "Color", "-1")))
             lblNáhledStylu.StateCommon.ShortText.Font = New Font(oldFnt.FontFamily, ini.ReadInteger("Style05", "Size", 9), newStyl)
             lblNáhledStylu.Text = "AaBb5"
         Catch ex As Exception
@@ -310,8 +304,7 @@ Partial Public Class Form1
             lblNáhledStylu.StateCommon.ShortText.TextH = PaletteRelativeAlign.Center
         End If
         Try
-            Dim bars As Color = Color.FromArgb(CInt(ini.ReadString("Style06", "Color", "-1")))
-            lblNáhledStylu.StateCommon.ShortText.Color1 = bars
+            lblNáhledStylu.StateCommon.ShortText.Color1 = Color.FromArgb(CInt(ini.ReadString("Style06", "Color", "-1")))
             lblNáhledStylu.StateCommon.ShortText.Font = New Font(oldFnt.FontFamily, ini.ReadInteger("Style06", "Size", 9), newStyl)
             lblNáhledStylu.Text = "AaBb6"
         Catch ex As Exception
@@ -342,8 +335,7 @@ Partial Public Class Form1
             lblNáhledStylu.StateCommon.ShortText.TextH = PaletteRelativeAlign.Center
         End If
         Try
-            Dim bars As Color = Color.FromArgb(CInt(ini.ReadString("Style07", "Color", "-1")))
-            lblNáhledStylu.StateCommon.ShortText.Color1 = bars
+            lblNáhledStylu.StateCommon.ShortText.Color1 = Color.FromArgb(CInt(ini.ReadString("Style07", "Color", "-1")))
             lblNáhledStylu.StateCommon.ShortText.Font = New Font(oldFnt.FontFamily, ini.ReadInteger("Style07", "Size", 9), newStyl)
             lblNáhledStylu.Text = "AaBb7"
         Catch ex As Exception
@@ -374,8 +366,7 @@ Partial Public Class Form1
             lblNáhledStylu.StateCommon.ShortText.TextH = PaletteRelativeAlign.Center
         End If
         Try
-            Dim bars As Color = Color.FromArgb(CInt(ini.ReadString("Style08", "Color", "-1")))
-            lblNáhledStylu.StateCommon.ShortText.Color1 = bars
+            lblNáhledStylu.StateCommon.ShortText.Color1 = Color.FromArgb(CInt(ini.ReadString("Style08", "Color", "-1")))
             lblNáhledStylu.StateCommon.ShortText.Font = New Font(oldFnt.FontFamily, ini.ReadInteger("Style08", "Size", 9), newStyl)
             lblNáhledStylu.Text = "AaBb8"
         Catch ex As Exception
@@ -406,8 +397,7 @@ Partial Public Class Form1
             lblNáhledStylu.StateCommon.ShortText.TextH = PaletteRelativeAlign.Center
         End If
         Try
-            Dim bars As Color = Color.FromArgb(CInt(ini.ReadString("Style09", "Color", "-1")))
-            lblNáhledStylu.StateCommon.ShortText.Color1 = bars
+            lblNáhledStylu.StateCommon.ShortText.Color1 = Color.FromArgb(CInt(ini.ReadString("Style09", "Color", "-1")))
             lblNáhledStylu.StateCommon.ShortText.Font = New Font(oldFnt.FontFamily, ini.ReadInteger("Style09", "Size", 9), newStyl)
             lblNáhledStylu.Text = "AaBb9"
         Catch ex As Exception
