@@ -9,7 +9,6 @@ Partial Public Class Form1
     End Sub
     ' pro práci s poznámkami je nutná AKTIVACE
 
-    '-------------------------------------------------------------DOKOMPLETOVÁNO--------------------------------------------------------------------------
     'PŘESUN POZNÁMKY
 
     '   -podmínky: musí být vybrána zdrojová poznámka a cílová skupina

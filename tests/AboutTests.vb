@@ -4,7 +4,7 @@ Public Class AboutTests
     Inherits FormTest
 
     <Test>
-    Public Sub J31_ManualActivationRefusesAWrongKeyAndTheEndKeyClearsActivation()
+    Public Sub ManualActivationRefusesAWrongKeyAndTheEndKeyClearsActivation()
         Start()
         f.XtraTabControl2.SelectedTabPage = f.TabAbout
         f.tbActOverMail.Text = "jan.novak@example.cz"

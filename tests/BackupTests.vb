@@ -18,7 +18,7 @@ Public Class BackupTests
     End Sub
 
     <Test>
-    Public Sub J26_BackupZipsTheNotesAndIsListedAtOnce()
+    Public Sub BackupZipsTheNotesAndIsListedAtOnce()
         OpenBackup()
         CollectionAssert.AreEqual({"2025.1.2 3-4-5-6.zip"}, f.listZálohy.Items)
         f.KryptonButton29.PerformClick()
@@ -31,7 +31,7 @@ Public Class BackupTests
     End Sub
 
     <Test>
-    Public Sub J27_OpeningABackupOrTheNotesHandsThemToTheSystem()
+    Public Sub OpeningABackupOrTheNotesHandsThemToTheSystem()
         OpenBackup()
         f.KryptonButton32.PerformClick()
         Assert.AreEqual("Nejprve vyberte zálohu, kterou chcete otevřít", LastSaid)
@@ -51,7 +51,7 @@ Public Class BackupTests
     End Sub
 
     <Test>
-    Public Sub J28_BackupIsDeletedAfterAQuestion()
+    Public Sub BackupIsDeletedAfterAQuestion()
         OpenBackup()
         f.listZálohy.SelectedIndex = 0
         f.KryptonButton30.PerformClick()

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Gold_MyMemory
 
 ''' <summary>
-''' The Editor tab's jobs (J9-J19), driven on the real Form1 as a user does.
+''' The Editor tab's jobs, driven on the real Form1 as a user does.
 ''' </summary>
 Public Class EditorTests
     Inherits FormTest
@@ -50,7 +50,7 @@ Public Class EditorTests
     End Sub
 
     <Test>
-    Public Sub J09_NewNoteSavesIntoItsGroupFolder()
+    Public Sub NewNoteSavesIntoItsGroupFolder()
         StartEditor()
         f.rtBox.Text = Věta
         f.btnUložit.PerformClick()
@@ -76,7 +76,7 @@ Public Class EditorTests
     End Sub
 
     <Test>
-    Public Sub J10_OpenEditAndSwitchSavesTheNote()
+    Public Sub OpenEditAndSwitchSavesTheNote()
         Dim úkol = Note("Práce", "Úkol", "one")
         Dim plán = Note("Práce", "Plán", "two")
         StartEditor()
@@ -143,7 +143,7 @@ Public Class EditorTests
     End Sub
 
     <Test>
-    Public Sub J11_ClipboardRightClickMenuUndoAndRedo()
+    Public Sub ClipboardRightClickMenuUndoAndRedo()
         StartEditor()
         f.rtBox.Text = "alpha beta"
         f.rtBox.Select(0, 5)
@@ -173,7 +173,7 @@ Public Class EditorTests
     End Sub
 
     <Test>
-    Public Sub J12_FormattingButtonsFollowTheSelection()
+    Public Sub FormattingButtonsFollowTheSelection()
         StartEditor()
         f.rtBox.Text = "abc def ghi"
         f.rtBox.Select(0, 3)
@@ -255,7 +255,7 @@ Public Class EditorTests
     End Sub
 
     <Test>
-    Public Sub J13_StylePresetIsSavedPreviewedAndApplied()
+    Public Sub StylePresetIsSavedPreviewedAndApplied()
         StartEditor()
         f.rtBox.Text = "abc def"
         f.rtBox.Select(0, 3)
@@ -289,7 +289,7 @@ Public Class EditorTests
     End Sub
 
     <Test>
-    Public Sub J14_InsertDateAndDiaryHeaderAtTheCaret()
+    Public Sub InsertDateAndDiaryHeaderAtTheCaret()
         Dim cesta = Note("Deník", "Dnes", "x")
         '//Bez ikony na panelu úloh Mono okno po Load vytvoří znovu
         File.AppendAllText(Ini, "OnTask=False" & vbCrLf)
@@ -325,7 +325,7 @@ Public Class EditorTests
     End Sub
 
     <Test>
-    Public Sub J15_SymbolNeedsActivationAndKeepsTheClipboard()
+    Public Sub SymbolNeedsActivationAndKeepsTheClipboard()
         StartEditor()
         Assert.AreEqual({35, 35}, {f.ImageList1.Images.Count, f.ImageList2.Images.Count})
         f.rtBox.Text = "x"
@@ -340,7 +340,7 @@ Public Class EditorTests
     End Sub
 
     <Test>
-    Public Sub J16_PrintPageSetupAndPreviewOverSeveralPages()
+    Public Sub PrintPageSetupAndPreviewOverSeveralPages()
         StartEditor()
         f.rtBox.Text = String.Join(vbLf, Enumerable.Range(1, 150).Select(Function(i) "line " & i))
         f.KryptonButton12.PerformClick()
@@ -401,7 +401,7 @@ Public Class EditorTests
     End Sub
 
     <Test>
-    Public Sub J17_NoteDetailsShowCharactersSizeAndLastChange()
+    Public Sub NoteDetailsShowCharactersSizeAndLastChange()
         Dim cesta = Note("Práce", "Úkol", New String("a"c, 4987))
         Dim změněno = New Date(2025, 3, 4, 5, 6, 7)
         File.SetLastWriteTime(cesta, změněno)
@@ -417,7 +417,7 @@ Public Class EditorTests
     End Sub
 
     <Test>
-    Public Sub J18_PinnedNotesOpenAndPanelsFold()
+    Public Sub PinnedNotesOpenAndPanelsFold()
         Note("Práce", "Úkol", "pinned")
         File.AppendAllText(Ini, "[JumpList]" & vbCrLf & "Item2Sek=Práce" & vbCrLf & "Item2Poz=Úkol" & vbCrLf)
         StartEditor()
@@ -445,7 +445,7 @@ Public Class EditorTests
     End Sub
 
     <Test>
-    Public Sub J19_PreviewWindowBesideTheMainWindow()
+    Public Sub PreviewWindowBesideTheMainWindow()
         Note("Práce", "Úkol", "preview text")
         StartEditor()
         f.KryptonCheckButton1.PerformClick()

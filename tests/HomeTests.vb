@@ -28,7 +28,7 @@ Public Class HomeTests
     End Function
 
     <Test>
-    Public Sub J05_VersionCheckShowsNewestVersionFromUpdateServer()
+    Public Sub VersionCheckShowsNewestVersionFromUpdateServer()
         Dim server = Serve("4.3")
         Try
             Start()
@@ -50,7 +50,7 @@ Public Class HomeTests
     End Sub
 
     <Test>
-    Public Sub J06_ActivationKeyDownloadIsRefusedAndProgramStaysUnactivated()
+    Public Sub ActivationKeyDownloadIsRefusedAndProgramStaysUnactivated()
         Start()
         f.btnAktivovat.PerformClick()
         StringAssert.StartsWith("Nepodařilo se stáhnout aktivační klíč", f.lblStavAktivace.Text)
@@ -60,7 +60,7 @@ Public Class HomeTests
     End Sub
 
     <Test>
-    Public Sub J07_DemoActivationUnlocksActionsForThisRun()
+    Public Sub DemoActivationUnlocksActionsForThisRun()
         Start()
         f.XtraTabControl2.SelectedTabPage = f.TabManager
         f.KryptonButton27.PerformClick()
@@ -74,7 +74,7 @@ Public Class HomeTests
     End Sub
 
     <Test>
-    Public Sub J08_LinksAreHandedToTheSystemAndMailSaysWhenNothingOpensIt()
+    Public Sub LinksAreHandedToTheSystemAndMailSaysWhenNothingOpensIt()
         Start()
         Dim otevřeno = Opener()
         f.KryptonButton37.PerformClick()

@@ -16,7 +16,7 @@ Public Class ManagerTests
     End Sub
 
     <Test>
-    Public Sub J20_TreeShowsGroupsWithTheirNotes()
+    Public Sub TreeShowsGroupsWithTheirNotes()
         OpenManager("Domov\Nákup", "Domov\Vaření", "Práce\Úkol")
         CollectionAssert.AreEquivalent({"Domov", "Práce"}, f.lbSekce.Items)
         Dim tree = f.lbManager.Items.Cast(Of String).ToList()
@@ -27,7 +27,7 @@ Public Class ManagerTests
     End Sub
 
     <Test>
-    Public Sub J21_GroupsAreCreatedRenamedAndDeleted()
+    Public Sub GroupsAreCreatedRenamedAndDeleted()
         OpenManager("Domov\Nákup")
         f.tbNováSekce.Text = "Archiv"
         f.KryptonButton24.PerformClick()
@@ -48,7 +48,7 @@ Public Class ManagerTests
     End Sub
 
     <Test>
-    Public Sub J22_NotesAreMovedRenamedAndDeleted()
+    Public Sub NotesAreMovedRenamedAndDeleted()
         OpenManager("Domov\Nákup", "Práce\Úkol", "Abc\Úkol")
         Pick(f.lbManager, "   >  Nákup")
         Pick(f.lbSekce, "Práce")
@@ -87,7 +87,7 @@ Public Class ManagerTests
     End Sub
 
     <Test>
-    Public Sub J23_JumpListSlotIsFilledAndReleased()
+    Public Sub JumpListSlotIsFilledAndReleased()
         OpenManager("Domov\Nákup", "Abc\Plán")
         Dim output As New StringWriter, console0 = Console.Out
         Console.SetOut(output)
@@ -128,7 +128,7 @@ Public Class ManagerTests
     End Function
 
     <Test>
-    Public Sub J24_PreviewWindowShowsTheSelectedNote()
+    Public Sub PreviewWindowShowsTheSelectedNote()
         OpenManager("Domov\Nákup", "Abc\Plán")
         Pick(f.lbManager, "   >  Nákup")
         f.KryptonButton99.PerformClick()
@@ -148,7 +148,7 @@ Public Class ManagerTests
     End Sub
 
     <Test>
-    Public Sub J25_QuickBackupZipsTheNotes()
+    Public Sub QuickBackupZipsTheNotes()
         OpenManager("Domov\Nákup")
         f.KryptonButton34.PerformClick()
         Dim zálohy = Directory.GetFiles(Path.Combine(App, "Backup", "test", User), "*.zip")

@@ -4,7 +4,7 @@ Public Class SettingsTests
     Inherits FormTest
 
     <Test>
-    Public Sub J29_SavedSettingsAreAppliedAtTheNextStart()
+    Public Sub SavedSettingsAreAppliedAtTheNextStart()
         Start()
         f.XtraTabControl2.SelectedTabPage = f.TabSettings
         f.numOpacity.Value = 80
@@ -33,7 +33,7 @@ Public Class SettingsTests
     End Sub
 
     <Test>
-    Public Sub J30_TrayIconClickBringsTheHiddenWindowBack()
+    Public Sub TrayIconClickBringsTheHiddenWindowBack()
         File.AppendAllText(Ini, "HideToSysTray=True" & vbCrLf)
         '//Minimalizaci provede správce oken: openbox v displeji Xvfb, jen po dobu testu
         Dim správce = System.Diagnostics.Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False})

@@ -23,7 +23,7 @@ Public Class StartTests
     End Function
 
     <Test>
-    Public Sub J01_StartOpensSixTabsWithSettingsAndStatistics()
+    Public Sub StartOpensSixTabsWithSettingsAndStatistics()
         Directory.CreateDirectory(Path.Combine(Notes, "Práce"))
         File.WriteAllText(Path.Combine(Notes, "Práce", "Úkol.rtf"), "{\rtf1 a}")
         File.AppendAllText(Ini, "LocX=40" & vbCrLf & "LocY=30" & vbCrLf & "SizX=700" & vbCrLf & "SizY=500" & vbCrLf & "Opac=85" & vbCrLf & "OnTop=True" & vbCrLf & "OnTask=False" & vbCrLf & "[Stat]" & vbCrLf & "StSum=4" & vbCrLf & "StLast=1.1.2026" & vbCrLf)
@@ -42,7 +42,7 @@ Public Class StartTests
     End Sub
 
     <Test>
-    Public Sub J02_RtfFromCommandLineOpensInEditor()
+    Public Sub RtfFromCommandLineOpensInEditor()
         Directory.CreateDirectory(Path.Combine(Notes, "Práce"))
         File.WriteAllText(Path.Combine(Notes, "Práce", "Úkol.rtf"), "{\rtf1 uvnitr}")
         Start(Path.Combine(Notes, "Práce", "Úkol.rtf"))
@@ -89,7 +89,7 @@ Public Class StartTests
     End Sub
 
     <Test>
-    Public Sub J03_LooseNotesOfOlderVersionMoveToImportovano()
+    Public Sub LooseNotesOfOlderVersionMoveToImportovano()
         Dim volné = {"Porada", "Nákup", "Beta", "Deník", "Agenda"}
         Directory.CreateDirectory(Path.Combine(Notes, "Importováno"))
         For Each n In volné
@@ -110,7 +110,7 @@ Public Class StartTests
     End Sub
 
     <Test>
-    Public Sub J04_CloseSavesBoundsAndOpenNoteAndAsksForNewNote()
+    Public Sub CloseSavesBoundsAndOpenNoteAndAsksForNewNote()
         Directory.CreateDirectory(Path.Combine(Notes, "Práce"))
         File.WriteAllText(Path.Combine(Notes, "Práce", "Úkol.rtf"), "{\rtf1 staré}")
         Start()
